@@ -1,0 +1,175 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FRMADMIN_ENTRY
+	Inherits System.Windows.Forms.Form
+	
+	''' <summary>
+	''' Designer variable used to keep track of non-visual components.
+	''' </summary>
+	Private components As System.ComponentModel.IContainer
+	
+	''' <summary>
+	''' Disposes resources used by the form.
+	''' </summary>
+	''' <param name="disposing">true if managed resources should be disposed; otherwise, false.</param>
+	Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+		If disposing Then
+			If components IsNot Nothing Then
+				components.Dispose()
+			End If
+		End If
+		MyBase.Dispose(disposing)
+	End Sub
+	
+	''' <summary>
+	''' This method is required for Windows Forms designer support.
+	''' Do not change the method contents inside the source code editor. The Forms designer might
+	''' not be able to load this method if it was changed manually.
+	''' </summary>
+	Private Sub InitializeComponent()
+		Me.btnClose = New System.Windows.Forms.Button()
+		Me.btnSave = New System.Windows.Forms.Button()
+		Me.txtNumber = New System.Windows.Forms.TextBox()
+		Me.label4 = New System.Windows.Forms.Label()
+		Me.txtUsername = New System.Windows.Forms.TextBox()
+		Me.label3 = New System.Windows.Forms.Label()
+		Me.txtPos = New System.Windows.Forms.TextBox()
+		Me.label2 = New System.Windows.Forms.Label()
+		Me.txtName = New System.Windows.Forms.TextBox()
+		Me.label1 = New System.Windows.Forms.Label()
+		Me.SuspendLayout
+		'
+		'btnClose
+		'
+		Me.btnClose.Font = New System.Drawing.Font("Segoe UI Semibold", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+		Me.btnClose.Location = New System.Drawing.Point(606, 152)
+		Me.btnClose.Name = "btnClose"
+		Me.btnClose.Size = New System.Drawing.Size(108, 28)
+		Me.btnClose.TabIndex = 6
+		Me.btnClose.Text = "Close"
+		Me.btnClose.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+		Me.btnClose.UseVisualStyleBackColor = true
+		AddHandler Me.btnClose.Click, AddressOf Me.BtnCloseClick
+		'
+		'btnSave
+		'
+		Me.btnSave.Font = New System.Drawing.Font("Segoe UI Semibold", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+		Me.btnSave.Location = New System.Drawing.Point(492, 152)
+		Me.btnSave.Name = "btnSave"
+		Me.btnSave.Size = New System.Drawing.Size(108, 28)
+		Me.btnSave.TabIndex = 5
+		Me.btnSave.Text = "Save"
+		Me.btnSave.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+		Me.btnSave.UseVisualStyleBackColor = true
+		AddHandler Me.btnSave.Click, AddressOf Me.BtnSaveClick
+		'
+		'txtNumber
+		'
+		Me.txtNumber.Font = New System.Drawing.Font("Segoe UI", 12!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+		Me.txtNumber.Location = New System.Drawing.Point(143, 82)
+		Me.txtNumber.Name = "txtNumber"
+		Me.txtNumber.Size = New System.Drawing.Size(571, 29)
+		Me.txtNumber.TabIndex = 3
+		'
+		'label4
+		'
+		Me.label4.AutoSize = true
+		Me.label4.Font = New System.Drawing.Font("Segoe UI", 12!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+		Me.label4.Location = New System.Drawing.Point(12, 85)
+		Me.label4.Name = "label4"
+		Me.label4.Size = New System.Drawing.Size(125, 21)
+		Me.label4.TabIndex = 16
+		Me.label4.Text = "Contact Number"
+		'
+		'txtUsername
+		'
+		Me.txtUsername.Font = New System.Drawing.Font("Segoe UI", 12!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+		Me.txtUsername.Location = New System.Drawing.Point(143, 117)
+		Me.txtUsername.Name = "txtUsername"
+		Me.txtUsername.Size = New System.Drawing.Size(571, 29)
+		Me.txtUsername.TabIndex = 4
+		'
+		'label3
+		'
+		Me.label3.AutoSize = true
+		Me.label3.Font = New System.Drawing.Font("Segoe UI", 12!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+		Me.label3.Location = New System.Drawing.Point(56, 120)
+		Me.label3.Name = "label3"
+		Me.label3.Size = New System.Drawing.Size(81, 21)
+		Me.label3.TabIndex = 13
+		Me.label3.Text = "Username"
+		'
+		'txtPos
+		'
+		Me.txtPos.Font = New System.Drawing.Font("Segoe UI", 12!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+		Me.txtPos.Location = New System.Drawing.Point(143, 47)
+		Me.txtPos.Name = "txtPos"
+		Me.txtPos.Size = New System.Drawing.Size(571, 29)
+		Me.txtPos.TabIndex = 2
+		'
+		'label2
+		'
+		Me.label2.AutoSize = true
+		Me.label2.Font = New System.Drawing.Font("Segoe UI", 12!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+		Me.label2.Location = New System.Drawing.Point(72, 50)
+		Me.label2.Name = "label2"
+		Me.label2.Size = New System.Drawing.Size(65, 21)
+		Me.label2.TabIndex = 10
+		Me.label2.Text = "Position"
+		'
+		'txtName
+		'
+		Me.txtName.Font = New System.Drawing.Font("Segoe UI", 12!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+		Me.txtName.Location = New System.Drawing.Point(143, 12)
+		Me.txtName.Name = "txtName"
+		Me.txtName.Size = New System.Drawing.Size(571, 29)
+		Me.txtName.TabIndex = 1
+		'
+		'label1
+		'
+		Me.label1.AutoSize = true
+		Me.label1.Font = New System.Drawing.Font("Segoe UI", 12!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+		Me.label1.Location = New System.Drawing.Point(35, 15)
+		Me.label1.Name = "label1"
+		Me.label1.Size = New System.Drawing.Size(102, 21)
+		Me.label1.TabIndex = 7
+		Me.label1.Text = "Admin Name"
+		'
+		'FRMADMIN_ENTRY
+		'
+		Me.AutoScaleDimensions = New System.Drawing.SizeF(6!, 13!)
+		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+		Me.ClientSize = New System.Drawing.Size(726, 189)
+		Me.ControlBox = false
+		Me.Controls.Add(Me.btnClose)
+		Me.Controls.Add(Me.btnSave)
+		Me.Controls.Add(Me.txtNumber)
+		Me.Controls.Add(Me.label4)
+		Me.Controls.Add(Me.txtUsername)
+		Me.Controls.Add(Me.label3)
+		Me.Controls.Add(Me.txtPos)
+		Me.Controls.Add(Me.label2)
+		Me.Controls.Add(Me.txtName)
+		Me.Controls.Add(Me.label1)
+		Me.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+		Me.KeyPreview = true
+		Me.Name = "FRMADMIN_ENTRY"
+		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+		Me.Text = "MANAGE ADMIN"
+		AddHandler FormClosing, AddressOf Me.FRMADMIN_ENTRYFormClosing
+		AddHandler Load, AddressOf Me.FRMADMIN_ENTRYLoad
+		AddHandler KeyDown, AddressOf Me.FRMADMIN_ENTRYKeyDown
+		Me.ResumeLayout(false)
+		Me.PerformLayout
+	End Sub
+	Private txtPos As System.Windows.Forms.TextBox
+	Private label2 As System.Windows.Forms.Label
+	Private txtName As System.Windows.Forms.TextBox
+	Private label1 As System.Windows.Forms.Label
+	Private btnClose As System.Windows.Forms.Button
+	Private btnSave As System.Windows.Forms.Button
+	Private txtNumber As System.Windows.Forms.TextBox
+	Private label4 As System.Windows.Forms.Label
+	Private txtUsername As System.Windows.Forms.TextBox
+	Private label3 As System.Windows.Forms.Label
+End Class
