@@ -53,6 +53,10 @@ Public Partial Class MainForm
 		HomeScreen()
 		SettingsUpdate()
 		disableForm()
+		' With no reachable main database the connection screen comes first, to set its place.
+		Dim con As New SQLControls
+		con.InitConnection()
+		If Not con.hasConnection Then FRMDBCON.ShowDialog()
 		compName = getCompanyName
 
 		lbMain.Text = compName
@@ -67,7 +71,8 @@ Public Partial Class MainForm
 		        nStyle = GetWindowLong(frm.Handle, GWL_EXSTYLE)
 		        ' Removes the sunken edge the MdiClient draws around the child area.
 		        nStyle  = nStyle AND NOT WS_EX_CLIENTEDGE
-		        SetWindowLong(frm.Handle, GWL_EXSTYLE, nStyle)
+		        ' Mono has no SetWindowLong entry point; the border then simply stays.
+		        Try : SetWindowLong(frm.Handle, GWL_EXSTYLE, nStyle) : Catch ex As EntryPointNotFoundException : End Try
 		        ' Changing the extended style alone does not redraw the frame. Nudging the width
 		        ' forces a resize so the border removal shows.
 		        frm.Width += 1

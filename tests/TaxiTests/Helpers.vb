@@ -1,0 +1,172 @@
+Imports System.Configuration
+Imports System.IO
+Imports FirebirdSql.Data.FirebirdClient
+
+''' <summary>
+''' Shared setup: fresh databases from db/*.sql for each test, direct reads of them, the forms'
+''' controls by name, and answers for the dialogs (MsgBox, pickers) the code opens.
+''' </summary>
+Public Module Helpers
+    Public MainDb, InvDb As String
+    Private ReadOnly Root As String = FindRoot()
+    Private counter As Integer
+
+    Private Function FindRoot() As String
+        Dim d As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(d, "db", "main.sql"))
+            d = Path.GetDirectoryName(d.TrimEnd("/"c))
+        Loop
+        Return d
+    End Function
+
+    Private Function ConnString(file As String) As String
+        Return "User=SYSDBA;Password=masterkey;DataSource=localhost;Port=3050;Dialect=3;Database=" & file
+    End Function
+
+    ''' <summary>
+    ''' Creates both databases anew, points the program's settings at them and logs in as user 1.
+    ''' </summary>
+    Public Sub Fresh()
+        Dim dir As String = "/tmp/taxitests"
+        Directory.CreateDirectory(dir)
+        counter += 1
+        Dim stamp As String = Process.GetCurrentProcess.Id & "_" & counter
+        MainDb = Path.Combine(dir, "main" & stamp & ".fdb")
+        InvDb = Path.Combine(dir, "inv" & stamp & ".fdb")
+        Create(MainDb, "main.sql")
+        Create(InvDb, "inventory.sql")
+        Dim s As ApplicationSettingsBase = GetType(MainForm).Assembly.GetType("Taxi_Management_System.My.MySettings") _
+            .GetProperty("Default").GetValue(Nothing)
+        s("dbserver") = "localhost"
+        s("dbport") = 3050
+        s("dbpath") = MainDb
+        s("dbpath2") = InvDb
+        s("MustUpgrade") = False
+        isLoggedIn = True
+        userid = 1
+        userlevel = 1
+        userfullname = "ADMINISTRATOR"
+        compName = "TAXI COMPANY"
+        Answers.Clear()
+        Said.Clear()
+    End Sub
+
+    Private Sub Create(file As String, script As String)
+        FbConnection.CreateDatabase(ConnString(file), 8192, False, True)
+        Dim text As String = System.IO.File.ReadAllText(Path.Combine(Root, "db", script))
+        Using con As New FbConnection(ConnString(file))
+            con.Open()
+            For Each stmt As String In text.Split(";"c)
+                Dim body As String = System.Text.RegularExpressions.Regex.Replace(stmt, "/\*.*?\*/", "", System.Text.RegularExpressions.RegexOptions.Singleline).Trim
+                If body = "" OrElse body.ToUpper = "COMMIT" Then Continue For
+                Using cmd As New FbCommand(body, con)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
+    Private Function Run(file As String, sql As String, args() As Object) As DataTable
+        Using con As New FbConnection(ConnString(file))
+            con.Open()
+            Using cmd As New FbCommand(sql, con)
+                For i As Integer = 0 To args.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, args(i))
+                Next
+                Dim dt As New DataTable
+                Using da As New FbDataAdapter(cmd)
+                    da.Fill(dt)
+                End Using
+                Return dt
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>Runs SQL on the test's main database (@p0, @p1 … take args).</summary>
+    Public Function Q(sql As String, ParamArray args() As Object) As DataTable
+        Return Run(MainDb, sql, args)
+    End Function
+
+    ''' <summary>Runs SQL on the test's inventory database.</summary>
+    Public Function QI(sql As String, ParamArray args() As Object) As DataTable
+        Return Run(InvDb, sql, args)
+    End Function
+
+    Public Function Scalar(sql As String, ParamArray args() As Object) As Object
+        Return Q(sql, args).Rows(0)(0)
+    End Function
+
+    Public Function Ctl(Of T As Control)(f As Control, name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    Public Sub SetText(f As Control, name As String, value As String)
+        Ctl(Of Control)(f, name).Text = value
+    End Sub
+
+    Public Sub Press(f As Control, name As String)
+        Ctl(Of Button)(f, name).PerformClick()
+    End Sub
+
+    ' ---- dialogs ----
+    ''' <summary>What each message box said, in order.</summary>
+    Public Said As New List(Of String)
+    Private ReadOnly Answers As New Queue(Of Action(Of Form))
+    Private ReadOnly Seen As New HashSet(Of Form)
+    Private WithEvents Ticker As Timer
+
+    ''' <summary>
+    ''' Queues answers for the next modal dialogs, in the order they open. A string answers a
+    ''' message box with that button ("Yes", "No", "OK"); an Action(Of Form) works a form.
+    ''' </summary>
+    Public Sub Expect(ParamArray items() As Object)
+        For Each it As Object In items
+            If TypeOf it Is String Then
+                Dim b As String = it
+                Answers.Enqueue(Sub(f) ClickButton(f, b))
+            Else
+                Answers.Enqueue(it)
+            End If
+        Next
+        If Ticker Is Nothing Then
+            Ticker = New Timer With {.Interval = 30}
+            Ticker.Start()
+        End If
+    End Sub
+
+    Public ReadOnly Property Pending As Integer
+        Get
+            Return Answers.Count
+        End Get
+    End Property
+
+    Private Sub ClickButton(f As Form, text As String)
+        For Each c As Control In f.Controls
+            If TypeOf c Is Button AndAlso c.Text.Replace("&", "") = text Then
+                CType(c, Button).PerformClick()
+                Return
+            End If
+        Next
+        f.Close()
+    End Sub
+
+    Private Sub TickerTick(sender As Object, e As EventArgs) Handles Ticker.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            If f.Modal AndAlso f.Visible AndAlso Not Seen.Contains(f) Then
+                Seen.Add(f)
+                If f.GetType.Name = "MessageBoxForm" Then Said.Add(MessageText(f))
+                If Answers.Count > 0 Then
+                    Answers.Dequeue()(f)
+                Else
+                    f.Close()
+                End If
+                Return
+            End If
+        Next
+    End Sub
+
+    Private Function MessageText(f As Form) As String
+        Dim fi = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return If(fi Is Nothing, f.Text, CStr(fi.GetValue(f)))
+    End Function
+End Module
