@@ -60,7 +60,8 @@ Public Partial Class FRMAR_VIEW
 		If dg.SelectedRows.Count < 1 Then Exit Sub
 		
 		With FRMAR_DETAILS
-			.arid = CInt(dg.SelectedCells(0).Value)
+			' The payments view has the payment id first and the receivable's id second.
+			.arid = CInt(dg.SelectedCells(If(cmbType.SelectedIndex = 0, 0, 1)).Value)
 			.ShowDialog()
 		End With
 	End Sub

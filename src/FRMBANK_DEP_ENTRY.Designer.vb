@@ -134,7 +134,7 @@ Partial Class FRMBANK_DEP_ENTRY
 		'
 		Me.AutoScaleDimensions = New System.Drawing.SizeF(6!, 13!)
 		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-		Me.ClientSize = New System.Drawing.Size(480, 189)
+		Me.ClientSize = New System.Drawing.Size(480, 209)
 		Me.ControlBox = false
 		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
 		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent

@@ -95,7 +95,7 @@ Public Partial Class FRMDENOMINATION_ENTRY1
 			_sc.AddParam("@DENID",_sc.GetID("DENID", "TBLDENOMINATION"),DbType.Int32)
 		End If
 		If isEdit = false Then
-			_sc.AddParam("@DENDATE",Now,DbType.Date)
+			_sc.AddParam("@DENDATE",date1,DbType.Date)
 		End If
 		_sc.AddParam("@CHECKS",Check,DbType.Double)
 		_sc.AddParam("@S1000",K1000,DbType.Double)

@@ -425,8 +425,9 @@ Public Class FRMDISBURSEMENT_CASH_ENTRY
 
 
 
-        ' The receivable is written only after the disbursement row succeeded.
-        If cmbDisType.SelectedIndex = 2 Then
+        ' The receivable is written only after the disbursement row succeeded, and only for a new
+        ' voucher: an edit keeps the receivable written when the voucher was made.
+        If cmbDisType.SelectedIndex = 2 And isEdit = False Then
 
             saveAR()
 

@@ -114,7 +114,7 @@ Partial Class FRMDRIVER_CHILD
 		'
 		Me.AutoScaleDimensions = New System.Drawing.SizeF(6!, 13!)
 		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-		Me.ClientSize = New System.Drawing.Size(430, 155)
+		Me.ClientSize = New System.Drawing.Size(430, 175)
 		Me.ControlBox = false
 		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
 		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent

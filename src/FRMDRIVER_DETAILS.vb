@@ -139,6 +139,7 @@ Public Partial Class FRMDRIVER_DETAILS
 		
 		' An empty or unreadable path leaves the picture box empty rather than raising an error.
 		Call loadImage(row("DIMGPATH").ToString)
+		pb.Tag = If(IsDBNull(row("DIMGPATH")), Nothing, row("DIMGPATH").ToString)
 		
 		cmd.AddParam("@id", id, DbType.Int32)
 		' Rows come back in LINE order. SaveData numbers LINE from the grid position, so children
@@ -191,8 +192,8 @@ Public Partial Class FRMDRIVER_DETAILS
 		If cbBlocklisted.Checked = True Then
 			blocklisted = 1
 		End If
-		' pb.Tag is set only by Browse and cleared by Clear or clearFields. When it is Nothing,
-		' DIMGPATH is saved as null.
+		' pb.Tag is set by LoadData and Browse and cleared by Clear or clearFields. When it is
+		' Nothing, DIMGPATH is saved as null.
 		If pb.Tag IsNot Nothing Then
 			cimg = pb.Tag.ToString
 		End If

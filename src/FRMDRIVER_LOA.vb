@@ -293,7 +293,7 @@ Public Partial Class FRMDRIVER_LOA
 		If (CInt(row("APPBY")) = 0) Then
 			cmbApproved.SelectedIndex = 0
 		Else
-			cmbApproved.SelectedIndex = cmbApproved.FindStringExact(CStr(row("APPNAME")))
+			cmbApproved.SelectedIndex = cmbApproved.FindStringExact(CStr(row("APPNAME1")))
 		End If
 		
 		loadUnit()

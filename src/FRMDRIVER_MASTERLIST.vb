@@ -355,7 +355,7 @@ Public Partial Class FRMDRIVER_MASTERLIST
                     loadLOA()
                 End If
             Case Keys.F6
-                viewDetails
+                If cmbType.SelectedIndex = 0 Then viewDetails
             Case Keys.F12
                 If cmbType.SelectedIndex = 0 Then
                     printing(1, 1) 'for masterlist portrait rouble col is 1

@@ -65,6 +65,7 @@ Public Partial Class FRMJO_CHECKINOUT
 		Me.txtDriver.Text = row("DNAME").ToString
 		Me.txtDriver.Tag = CInt(row("DID"))
 		Me.txtComplain.Text = row("COMPLAIN").ToString
+		Me.txtRemarks.Text = row("REMARKS").ToString
 		Me.dtSched.Value = CDate(row("JODATESCHED"))
 		' Nothing compared with an Integer is 0, so a MID of 0 means no mechanic; updateData
 		' writes 0 when the mechanic has been cleared.

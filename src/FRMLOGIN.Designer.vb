@@ -95,7 +95,7 @@ Partial Class FRMLOGIN
 		'
 		Me.AutoScaleDimensions = New System.Drawing.SizeF(6!, 13!)
 		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-		Me.ClientSize = New System.Drawing.Size(384, 120)
+		Me.ClientSize = New System.Drawing.Size(384, 140)
 		Me.ControlBox = false
 		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
 		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent

@@ -165,7 +165,7 @@ Partial Class FRMPO_ENTRY
 		'
 		Me.AutoScaleDimensions = New System.Drawing.SizeF(6!, 13!)
 		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-		Me.ClientSize = New System.Drawing.Size(726, 224)
+		Me.ClientSize = New System.Drawing.Size(726, 244)
 		Me.ControlBox = false
 		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
 		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent

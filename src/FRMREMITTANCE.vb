@@ -297,8 +297,8 @@ Public Partial Class FRMREMITTANCE
 		End If
 		
 		' check if already cancelled
-		If IsDbNull(dg.SelectedCells(11).Value) = False Then
-			If CInt(dg.SelectedCells(11).Value) = 1 Then
+		If IsDbNull(dg.SelectedCells(10).Value) = False Then
+			If CInt(dg.SelectedCells(10).Value) = 1 Then
 				MsgBox("Dispatched already cancelled.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
 				Exit Sub
 			End If

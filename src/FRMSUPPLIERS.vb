@@ -70,7 +70,7 @@ Public Partial Class FRMSUPPLIERS
         End With
     End Sub
     Sub BtnEditClick(sender As Object, e As EventArgs)
-       
+        editEntry()
     End Sub
     Sub editEntry()
         If dg.SelectedRows.Count < 1 Then

@@ -47,8 +47,7 @@ Public Partial Class FRMTAXI_DETAILS_UPDATE
 		' no match, FindStringExact returns -1 and nothing is selected.
 		Me.cmbClass.SelectedIndex = Me.cmbClass.FindStringExact(CStr(row.Item("RATEDESC")))
 		
-		' Tag holds the driver DID, and 0 means no driver. saveData writes this Tag into DID as
-		' is.
+		' Tag holds the driver DID, and 0 means no driver, which saveData writes as a null DID.
 		If IsDBNull(row.Item("DNAME")) = False Then
 			Me.txtAssign.Text = row.Item("DNAME").ToString
 			Me.txtAssign.Tag = CInt(row.Item("DID"))
@@ -107,7 +106,7 @@ Public Partial Class FRMTAXI_DETAILS_UPDATE
 		q.AddParam("@UMVFILE", Me.txtMVFile.Text.Trim, DbType.String)
 		q.AddParam("@UENGINE", Me.txtEngine.Text.Trim, DbType.String)
 		q.AddParam("@UCHASSIS", Me.txtChassis.Text.Trim, DbType.String)
-		q.AddParam("@DID", CInt(Me.txtAssign.Tag), DbType.Int32)
+		q.AddParam("@DID", If(CInt(Me.txtAssign.Tag) = 0, DBNull.Value, Me.txtAssign.Tag), DbType.Int32)
 		
 		If Me.isEdit = True Then
 			q.AddParam("@UID", Me.uid, DbType.Int32)

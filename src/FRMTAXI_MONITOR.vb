@@ -238,11 +238,11 @@ Public Partial Class FRMTAXI_MONITOR
 			Exit Sub
 	End If
 	
-	If IsDBNull(dg.SelectedCells(4).Value) = False Then
-		If dg.SelectedCells(4).Value.ToString.Contains("ON REPAIR") Then
+	If IsDBNull(dg.SelectedCells(9).Value) = False Then
+		If dg.SelectedCells(9).Value.ToString.Contains("REPAIR") Then
 			MsgBox("The unit is under repair.",MsgBoxStyle.Exclamation)
 			Exit Sub
-		ElseIf dg.SelectedCells(4).Value.ToString.Contains("DISPATCHED") Then
+		ElseIf dg.SelectedCells(9).Value.ToString.Contains("DISPATCHED") Then
 			MsgBox("The unit is currently dispatched.",MsgBoxStyle.Exclamation)
 			Exit Sub
 		End If

@@ -189,9 +189,11 @@ Partial Class FRMUSER_MANAGE
 		Me.Controls.Add(Me.pnHeaderCont)
 		Me.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
 		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+		Me.KeyPreview = true
 		Me.Name = "FRMUSER_MANAGE"
 		Me.Text = "FRMUSER_MANAGE"
 		AddHandler Load, AddressOf Me.FRMUSER_MANAGELoad
+		AddHandler KeyDown, AddressOf Me.FRMUSER_MANAGEKeyDown
 		Me.panel4.ResumeLayout(false)
 		CType(Me.dg,System.ComponentModel.ISupportInitialize).EndInit
 		Me.pnHeaderCont.ResumeLayout(false)
