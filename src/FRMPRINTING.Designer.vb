@@ -156,7 +156,7 @@ Partial Class FRMPRINTING
         '
         'pd
         '
-        AddHandler Me.pd.PrintPage, AddressOf Me.PdPrintPage
+        AddHandler Me.pd.PrintPage, AddressOf Me.DrawPageAsImage
         '
         'label8
         '
@@ -369,7 +369,7 @@ Partial Class FRMPRINTING
         '
         'pdClone
         '
-        AddHandler Me.pdClone.PrintPage, AddressOf Me.PdClonePrintPage
+        AddHandler Me.pdClone.PrintPage, AddressOf Me.DrawPageAsImage
         '
         'nudPreview
         '

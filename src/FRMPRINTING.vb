@@ -432,6 +432,42 @@ Partial Public Class FRMPRINTING
         e.Graphics.DrawString("jsreport " & userfullname & " " & Now().ToString, New Font(fontDefault, 8), drawBrush, leftmargin, e.PageBounds.Height - (botmargin - 21), frmtLeft)
     End Sub
 
+    ''' <summary>
+    ''' Under Mono a landscape page comes with portrait bounds, a printer's graphics place text in
+    ''' points but lines in hundredths of an inch, and landscape pages after the first come out
+    ''' turned and cut. So each page is drawn on a picture of the real page, three dots a unit; the
+    ''' printer gets portrait pages with a landscape picture turned onto them, and the preview,
+    ''' whose own picture stays portrait, gets the page fitted in.
+    ''' </summary>
+    Public Sub DrawPageAsImage(sender As Object, e As Printing.PrintPageEventArgs)
+        Dim landscape As Boolean = If(sender Is pd, rbLandscape.Checked, e.PageSettings.Landscape)
+        Dim pw As Integer = Math.Min(e.PageBounds.Width, e.PageBounds.Height)
+        Dim ph As Integer = Math.Max(e.PageBounds.Width, e.PageBounds.Height)
+        Dim w As Integer = If(landscape, ph, pw)
+        Dim h As Integer = If(landscape, pw, ph)
+        Using bmp As New Bitmap(w * 3, h * 3)
+            bmp.SetResolution(100, 100)
+            Dim page As New Printing.PrintPageEventArgs(Graphics.FromImage(bmp), e.MarginBounds, New Rectangle(0, 0, w, h), e.PageSettings)
+            page.Graphics.Clear(Color.White)
+            page.Graphics.ScaleTransform(3, 3)
+            If sender Is pd Then PdPrintPage(sender, page) Else PdClonePrintPage(sender, page)
+            e.HasMorePages = page.HasMorePages
+            page.Graphics.Dispose()
+            If sender Is pd Then
+                ' Mono keeps one graphics for the whole job, so each page starts from no turn.
+                e.Graphics.ResetTransform()
+                If landscape Then
+                    e.Graphics.TranslateTransform(pw, 0)
+                    e.Graphics.RotateTransform(90)
+                End If
+                e.Graphics.DrawImage(bmp, 0, 0, w, h)
+            Else
+                Dim k As Single = Math.Min(e.PageBounds.Width / w, e.PageBounds.Height / h)
+                e.Graphics.DrawImage(bmp, 0, 0, w * k, h * k)
+            End If
+        End Using
+    End Sub
+
     Public Sub LoadPrinter()
         Try
             Dim sPrt As String
@@ -508,6 +544,8 @@ Partial Public Class FRMPRINTING
         currentRow = 0
         pageNumber = 0
         ppc.Document = pdClone
+        ' Mono's preview keeps the pages it made for this document unless told to render anew.
+        ppc.InvalidatePreview()
         ' Printing is enabled only here, and every setting change disables it again. So MaxPage
         ' and rowCountPerPage always come from a preview made with the current settings.
         btnPrint.Enabled = True
@@ -547,11 +585,8 @@ Partial Public Class FRMPRINTING
             If pap.PaperName = cmbPaper.SelectedItem.ToString() Then
                 pd.PrinterSettings.DefaultPageSettings.PaperSize = pap
                 pd.DefaultPageSettings.PaperSize = pap
-                If rbPortrait.Checked = True Then
-                    pd.DefaultPageSettings.Landscape = False
-                Else
-                    pd.DefaultPageSettings.Landscape = True
-                End If
+                ' Pages go to the printer portrait; DrawPageAsImage turns a landscape layout.
+                pd.DefaultPageSettings.Landscape = False
             End If
         Next
         pd.PrinterSettings.FromPage = txtFrom.Text

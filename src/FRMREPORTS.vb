@@ -376,7 +376,7 @@ Public Partial Class FRMREPORTS
 		With FRMPRINTING
 			.nuleft.Value = 0.3
 			.nuright.Value = 0.3
-			.compName = My.Settings.businessname
+			.compName = compName
 			.headerText = CType(cmbReport.SelectedItem,KeyValuePair(Of Integer, String)).Value
 			.dateRange = dtRange
 			.dg = dg

@@ -107,6 +107,8 @@ Public Partial Class FRMSETTINGS
 		If isLoggedIn = False Then Exit Sub
 		sql.AddParam("@NAME", txtName.Text.Trim, DbType.String)
 		sql.ExecuteQuery("UPDATE TBLCOMPANY SET COMPNAME = @NAME WHERE COMPID = 1")
+		' Printouts take their header from compName, so the saved name shows on the next print.
+		compName = txtName.Text.Trim
 	End Sub
 	
 		

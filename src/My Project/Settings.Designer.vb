@@ -79,7 +79,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("A4")> _
         Public Property otherpaper() As String
             Get
                 Return CType(Me("otherpaper"), String)

@@ -42,6 +42,8 @@ Public Module Helpers
         s("dbpath") = MainDb
         s("dbpath2") = InvDb
         s("MustUpgrade") = False
+        s("otherprinter") = "PDF"
+        s("otherpaper") = "A4"
         isLoggedIn = True
         userid = 1
         userlevel = 1
@@ -125,7 +127,8 @@ Public Module Helpers
                 Dim b As String = it
                 Answers.Enqueue(Sub(f) ClickButton(f, b))
             Else
-                Answers.Enqueue(it)
+                Dim d As [Delegate] = it
+                Answers.Enqueue(Sub(f) d.DynamicInvoke(f))
             End If
         Next
         If Ticker Is Nothing Then

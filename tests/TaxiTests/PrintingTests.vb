@@ -1,0 +1,68 @@
+Imports System.IO
+
+Public Class PrintingTests
+    Private Function PdfFiles() As String()
+        Dim dir As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Return If(Directory.Exists(dir), Directory.GetFiles(dir, "*.pdf"), New String() {})
+    End Function
+
+    Private Function Shell(cmd As String, args As String) As String
+        Dim p As Process = Process.Start(New ProcessStartInfo(cmd, args) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        Dim text As String = p.StandardOutput.ReadToEnd
+        p.WaitForExit()
+        Return text
+    End Function
+
+    ''' <summary>Lets the preview render, then reads the page count it found.</summary>
+    Private Function PreviewPages(f As Form) As Integer
+        For i As Integer = 1 To 50
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Next
+        Return CInt(Ctl(Of TextBox)(f, "txtTo").Text)
+    End Function
+
+    ''' <summary>
+    ''' The masterlist's Print: the preview counts pages anew for landscape, and the PDF printer
+    ''' gets that many pages, the last one (read back by OCR) with the header and the last row.
+    ''' </summary>
+    <Fact>
+    Public Sub DriverMasterlistPrintsEveryRowToThePdfPrinter()
+        Fresh()
+        For i As Integer = 1 To 70
+            Q("INSERT INTO TBLDRIVERS (DID, DNAME) VALUES (@p0, @p1)", i, "DRIVER " & i)
+        Next
+        Dim before As String() = PdfFiles()
+        Dim portrait, landscape As Integer
+        Using list As New FRMDRIVER_MASTERLIST
+            list.Show()
+            list.LoadData()
+            Expect(Sub(f)
+                       portrait = PreviewPages(f)
+                       Ctl(Of RadioButton)(f, "rbLandscape").Checked = True
+                       Press(f, "btnPreview")
+                       landscape = PreviewPages(f)
+                       Press(f, "btnPrint")
+                       f.Close()
+                   End Sub)
+            list.printing(1, 1)
+        End Using
+        Assert.Equal(2, portrait)
+        Assert.Equal(3, landscape)
+
+        Dim pdf As String = Nothing
+        For i As Integer = 1 To 150
+            pdf = PdfFiles().Except(before).FirstOrDefault
+            If pdf IsNot Nothing AndAlso Shell("pdfinfo", """" & pdf & """").Contains("Pages:") Then Exit For
+            Threading.Thread.Sleep(200)
+        Next
+        Assert.Contains("Pages:           3", Shell("pdfinfo", """" & pdf & """"))
+        Dim png As String = Path.Combine(Path.GetTempPath, "taxiprint")
+        Shell("pdftoppm", "-png -r 150 -f 3 -l 3 -singlefile """ & pdf & """ " & png)
+        Dim text As String = Shell("tesseract", png & ".png - --psm 1")
+        Assert.Contains("TAXI COMPANY", text)
+        Assert.Contains("DRIVER MASTERLIST", text)
+        Assert.Contains("DRIVER 70", text)
+    End Sub
+End Class
