@@ -157,12 +157,14 @@ Public Module Helpers
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
             If f.Modal AndAlso f.Visible AndAlso Not Seen.Contains(f) Then
                 Seen.Add(f)
+                ' A default instance shown again is a new dialog once it has been hidden.
+                AddHandler f.VisibleChanged, Sub() If Not f.Visible Then Seen.Remove(f)
+                ' Mono's finalizer of an undisposed dialog touches the layout from its own thread.
+                GC.SuppressFinalize(f)
                 If f.GetType.Name = "MessageBoxForm" Then Said.Add(MessageText(f))
-                If Answers.Count > 0 Then
-                    Answers.Dequeue()(f)
-                Else
-                    f.Close()
-                End If
+                ' The answer runs after this tick, so a dialog it opens gets its own answer.
+                Dim answer As Action(Of Form) = If(Answers.Count > 0, Answers.Dequeue(), Sub(x) x.Close())
+                f.BeginInvoke(Sub() answer(f))
                 Return
             End If
         Next
@@ -171,5 +173,42 @@ Public Module Helpers
     Private Function MessageText(f As Form) As String
         Dim fi = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Return If(fi Is Nothing, f.Text, CStr(fi.GetValue(f)))
+    End Function
+End Module
+
+Public Module GridHelpers
+    ''' <summary>Selects row i of the form's grid as a click on it would.</summary>
+    Public Sub SelectRow(f As Control, i As Integer, Optional grid As String = "dg")
+        Dim dg As DataGridView = Ctl(Of DataGridView)(f, grid)
+        dg.ClearSelection()
+        dg.Rows(i).Selected = True
+    End Sub
+
+    ''' <summary>The grid's cell values, row by row, as text.</summary>
+    Public Function Cells(f As Control, Optional grid As String = "dg") As List(Of String())
+        Dim dg As DataGridView = Ctl(Of DataGridView)(f, grid)
+        Return dg.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells.Cast(Of DataGridViewCell).Select(Function(c) If(c.Value Is Nothing, "", c.Value.ToString)).ToArray).ToList
+    End Function
+End Module
+
+Public Module KeyHelpers
+    ''' <summary>
+    ''' A key pressed while one of the form's boxes has focus: it reaches the form's KeyDown only
+    ''' when KeyPreview is on.
+    ''' </summary>
+    Public Sub Key(f As Form, k As Keys)
+        If Not f.KeyPreview Then Return
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(f, New Object() {New KeyEventArgs(k)})
+    End Sub
+End Module
+
+Public Module PickHelpers
+    ''' <summary>Answers a record picker: types the text to narrow its list, then Enter.</summary>
+    Public Function Pick(text As String) As Action(Of Form)
+        Return Sub(f)
+                   SetText(f, "txtSearch", text)
+                   Key(f, Keys.Enter)
+               End Sub
     End Function
 End Module
