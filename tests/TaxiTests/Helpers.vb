@@ -51,6 +51,8 @@ Public Module Helpers
         compName = "TAXI COMPANY"
         Answers.Clear()
         Said.Clear()
+        Failure = Nothing
+        Opened = 0
     End Sub
 
     Private Sub Create(file As String, script As String)
@@ -69,6 +71,7 @@ Public Module Helpers
     End Sub
 
     Private Function Run(file As String, sql As String, args() As Object) As DataTable
+        ThrowIfFailed()
         Using con As New FbConnection(ConnString(file))
             con.Open()
             Using cmd As New FbCommand(sql, con)
@@ -99,6 +102,7 @@ Public Module Helpers
     End Function
 
     Public Function Ctl(Of T As Control)(f As Control, name As String) As T
+        ThrowIfFailed()
         Return CType(f.Controls.Find(name, True)(0), T)
     End Function
 
@@ -113,6 +117,18 @@ Public Module Helpers
     ' ---- dialogs ----
     ''' <summary>What each message box said, in order.</summary>
     Public Said As New List(Of String)
+    ''' <summary>The first failure inside an answer; the test's next read of data throws it.</summary>
+    Public Failure As Exception
+
+    Public Sub ThrowIfFailed()
+        If Failure Is Nothing Then Return
+        Dim ex As Exception = Failure
+        Failure = Nothing
+        Throw New Exception("In a dialog: " & ex.Message, ex)
+    End Sub
+
+    ''' <summary>How many modal dialogs have opened since Fresh.</summary>
+    Public Opened As Integer
     Private ReadOnly Answers As New Queue(Of Action(Of Form))
     Private ReadOnly Seen As New HashSet(Of Form)
     Private WithEvents Ticker As Timer
@@ -157,6 +173,7 @@ Public Module Helpers
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
             If f.Modal AndAlso f.Visible AndAlso Not Seen.Contains(f) Then
                 Seen.Add(f)
+                Opened += 1
                 ' A default instance shown again is a new dialog once it has been hidden.
                 AddHandler f.VisibleChanged, Sub() If Not f.Visible Then Seen.Remove(f)
                 ' Mono's finalizer of an undisposed dialog touches the layout from its own thread.
@@ -164,7 +181,14 @@ Public Module Helpers
                 If f.GetType.Name = "MessageBoxForm" Then Said.Add(MessageText(f))
                 ' The answer runs after this tick, so a dialog it opens gets its own answer.
                 Dim answer As Action(Of Form) = If(Answers.Count > 0, Answers.Dequeue(), Sub(x) x.Close())
-                f.BeginInvoke(Sub() answer(f))
+                f.BeginInvoke(Sub()
+                                  Try
+                                      answer(f)
+                                  Catch ex As Exception
+                                      Failure = If(Failure, ex)
+                                      f.Close()
+                                  End Try
+                              End Sub)
                 Return
             End If
         Next
