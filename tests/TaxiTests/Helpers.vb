@@ -129,7 +129,9 @@ Public Module Helpers
 
     ''' <summary>How many modal dialogs have opened since Fresh.</summary>
     Public Opened As Integer
-    Private ReadOnly Answers As New Queue(Of Action(Of Form))
+    Private ReadOnly Answers As New List(Of Action(Of Form))
+    ' While an answer runs, the answers it queues come before those queued earlier.
+    Private insertAt As Integer = -1
     Private ReadOnly Seen As New HashSet(Of Form)
     Private WithEvents Ticker As Timer
 
@@ -139,12 +141,19 @@ Public Module Helpers
     ''' </summary>
     Public Sub Expect(ParamArray items() As Object)
         For Each it As Object In items
+            Dim answer As Action(Of Form)
             If TypeOf it Is String Then
                 Dim b As String = it
-                Answers.Enqueue(Sub(f) ClickButton(f, b))
+                answer = Sub(f) ClickButton(f, b)
             Else
                 Dim d As [Delegate] = it
-                Answers.Enqueue(Sub(f) d.DynamicInvoke(f))
+                answer = Sub(f) d.DynamicInvoke(f)
+            End If
+            If insertAt < 0 Then
+                Answers.Add(answer)
+            Else
+                Answers.Insert(insertAt, answer)
+                insertAt += 1
             End If
         Next
         If Ticker Is Nothing Then
@@ -180,13 +189,22 @@ Public Module Helpers
                 GC.SuppressFinalize(f)
                 If f.GetType.Name = "MessageBoxForm" Then Said.Add(MessageText(f))
                 ' The answer runs after this tick, so a dialog it opens gets its own answer.
-                Dim answer As Action(Of Form) = If(Answers.Count > 0, Answers.Dequeue(), Sub(x) x.Close())
+                Dim answer As Action(Of Form) = Sub(x) x.Close()
+                If Answers.Count > 0 Then
+                    answer = Answers(0)
+                    Answers.RemoveAt(0)
+                    If insertAt > 0 Then insertAt -= 1
+                End If
                 f.BeginInvoke(Sub()
+                                  Dim outer As Integer = insertAt
+                                  insertAt = 0
                                   Try
                                       answer(f)
                                   Catch ex As Exception
                                       Failure = If(Failure, ex)
                                       f.Close()
+                                  Finally
+                                      insertAt = outer
                                   End Try
                               End Sub)
                 Return
