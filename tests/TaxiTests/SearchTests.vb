@@ -50,7 +50,7 @@ Public Class SearchTests
         Q("INSERT INTO TBLTAXI_JOBORDER (JOID, JOFORMNO, UID, DID, COMPLAIN) VALUES (1, 'F1', 5, 1, 'BRAKES')")
         Q("INSERT INTO TBLTAXI_JOBORDER (JOID, JOFORMNO, UID, DID, COMPLAIN) VALUES (2, 'F2', 6, 1, 'LIGHTS')")
         Q("INSERT INTO TBLTAXI_JOBORDER (JOID, JOFORMNO, UID, DID, COMPLAIN) VALUES (3, 'F3', 5, 1, 'AIRCON')")
-        Dim listed As List(Of String())
+        Dim listed As List(Of String()) = Nothing
         Using s As New FRMSEARCH2
             s.src = "jo"
             s.inID = 5
