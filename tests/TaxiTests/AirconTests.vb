@@ -1,0 +1,50 @@
+Public Class AirconTests
+    <Fact>
+    Public Sub ModelsAddAndEditThenAMaintenanceRecordIsListed()
+        Fresh()
+        Using a As New FRMAC
+            a.Show()
+            Expect(Sub(l)
+                       Expect(Sub(f)
+                                  SetText(f, "txtModel", "CARRIER")
+                                  Press(f, "btnSave")
+                              End Sub)
+                       Key(l, Keys.F1)
+                       Expect(Sub(f)
+                                  SetText(f, "txtModel", "KOPPEL")
+                                  Press(f, "btnSave")
+                              End Sub)
+                       Key(l, Keys.F1)
+                       Key(l, Keys.F5)
+                       SelectRow(l, 0)
+                       Expect(Sub(f)
+                                  Assert.Equal("CARRIER", Ctl(Of TextBox)(f, "txtModel").Text)
+                                  SetText(f, "txtModel", "CARRIER X")
+                                  Press(f, "btnSave")
+                              End Sub)
+                       Key(l, Keys.F2)
+                       Key(l, Keys.F5)
+                       Assert.Equal({"1 CARRIER X", "2 KOPPEL"}, Cells(l).Select(Function(r) String.Join(" ", r)))
+                       l.Close()
+                   End Sub)
+            Press(a, "btnManage")
+
+            Expect(Sub(f)
+                       Expect(Pick("koppel"))
+                       Press(f, "btnLookup")
+                       Ctl(Of DateTimePicker)(f, "dt").Value = Today.AddDays(-2)
+                       SetText(f, "txtRemarks", "CLEANED")
+                       Press(f, "btnSave")
+                   End Sub)
+            Press(a, "btnNew")
+            Ctl(Of RadioButton)(a, "cb1").Checked = True
+            Expect(Pick("koppel"))
+            Press(a, "btnFind")
+            Press(a, "btnView")
+            Dim row As String() = Cells(a).Single
+            Assert.Equal({"1", "KOPPEL", "CLEANED"}, {row(0), row(2), row(3)})
+            Assert.Equal(Today.AddDays(-2), CDate(row(1)))
+        End Using
+        Assert.Equal(2, CInt(Scalar("SELECT ACID FROM TBLAC_MAINTENANCE")))
+    End Sub
+End Class
