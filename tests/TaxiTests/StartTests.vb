@@ -10,4 +10,24 @@ Public Class StartTests
             Assert.False(Ctl(Of Button)(f, "btnDriver").Visible)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AnUnreachableDatabaseOpensTheConnectionScreenFirst()
+        Fresh()
+        Dim settings = CType(GetType(MainForm).Assembly.GetType("Taxi_Management_System.My.MySettings") _
+            .GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim good As String = MainDb
+        settings("dbpath") = "/nowhere/missing.fdb"
+        Expect(Sub(f)
+                   Assert.Equal("/nowhere/missing.fdb", Ctl(Of TextBox)(f, "txtPath").Text)
+                   SetText(f, "txtPath", good)
+                   Press(f, "btnGSave")
+               End Sub)
+        Using m As New MainForm
+            m.Show()
+            Assert.Equal("TAXI COMPANY", Ctl(Of Label)(m, "lbMain").Text)
+        End Using
+        Assert.Equal(good, settings("dbpath"))
+        Assert.Equal(1, Opened)
+    End Sub
 End Class
