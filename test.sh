@@ -4,7 +4,7 @@ set -o pipefail
 cd "$(dirname "$0")"
 dotnet build -nologo -v q tests/TaxiTests/TaxiTests.vbproj || exit 1
 export MONO_IOMAP=all
-mono --debug ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
+timeout 1500 mono --debug ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
   tests/TaxiTests/bin/Debug/net48/TaxiTests.dll -parallel none -noshadow "$@" | tee /tmp/xunit.out
 rc=$?
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' /tmp/xunit.out |

@@ -254,3 +254,26 @@ Public Module PickHelpers
                End Sub
     End Function
 End Module
+
+Public Module StepHelpers
+    ''' <summary>
+    ''' Works the print dialog in steps a second apart, so that its preview renders in the
+    ''' dialog's own loop between them.
+    ''' </summary>
+    Public Function InSteps(ParamArray steps() As Action(Of Form)) As Action(Of Form)
+        Return Sub(f)
+                   Dim i As Integer = 0
+                   Dim t As New Timer With {.Interval = 1000}
+                   AddHandler t.Tick, Sub()
+                                          If i >= steps.Length Then
+                                              t.Stop()
+                                              Return
+                                          End If
+                                          i += 1
+                                          steps(i - 1)(f)
+                                      End Sub
+                   t.Start()
+               End Sub
+    End Function
+
+End Module

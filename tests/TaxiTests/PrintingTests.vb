@@ -14,12 +14,7 @@ Public Class PrintingTests
         Return text
     End Function
 
-    ''' <summary>Lets the preview render, then reads the page count it found.</summary>
-    Private Function PreviewPages(f As Form) As Integer
-        For i As Integer = 1 To 50
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Next
+    Private Function Pages(f As Form) As Integer
         Return CInt(Ctl(Of TextBox)(f, "txtTo").Text)
     End Function
 
@@ -38,14 +33,16 @@ Public Class PrintingTests
         Using list As New FRMDRIVER_MASTERLIST
             list.Show()
             list.LoadData()
-            Expect(Sub(f)
-                       portrait = PreviewPages(f)
-                       Ctl(Of RadioButton)(f, "rbLandscape").Checked = True
-                       Press(f, "btnPreview")
-                       landscape = PreviewPages(f)
-                       Press(f, "btnPrint")
-                       f.Close()
-                   End Sub)
+            Expect(InSteps(Sub(f)
+                               portrait = Pages(f)
+                               Ctl(Of RadioButton)(f, "rbLandscape").Checked = True
+                               Press(f, "btnPreview")
+                           End Sub,
+                           Sub(f)
+                               landscape = Pages(f)
+                               Press(f, "btnPrint")
+                           End Sub,
+                           Sub(f) f.Close()))
             list.printing(1, 1)
         End Using
         Assert.Equal(2, portrait)

@@ -58,10 +58,10 @@ Public Class ReportTests
         Using r As New FRMREPORTS
             r.Show()
             Generate(r, 0, #3/11/2026#)
-            Expect(Sub(f)
-                       header = CType(f, FRMPRINTING).compName
-                       f.Close()
-                   End Sub)
+            Expect(InSteps(Sub(f)
+                               header = CType(f, FRMPRINTING).compName
+                               f.Close()
+                           End Sub))
             Press(r, "btnPrint")
         End Using
         Assert.Equal("METRO CABS", header)
