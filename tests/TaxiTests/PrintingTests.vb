@@ -2,7 +2,7 @@ Imports System.IO
 
 Public Class PrintingTests
     Private Function PdfFiles() As String()
-        Dim dir As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim dir As String = Path.Combine(If(Environment.GetEnvironmentVariable("HOME"), "/root"), "PDF")
         Return If(Directory.Exists(dir), Directory.GetFiles(dir, "*.pdf"), New String() {})
     End Function
 
