@@ -37,40 +37,40 @@ Partial Class FRMLOGIN
 		'label1
 		'
 		Me.label1.AutoSize = true
-		Me.label1.Font = New System.Drawing.Font("Segoe UI", 12!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+		Me.label1.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
 		Me.label1.Location = New System.Drawing.Point(12, 15)
 		Me.label1.Name = "label1"
 		Me.label1.Text = "Username"
 		'
 		'txtUsername
 		'
-		Me.txtUsername.Font = New System.Drawing.Font("Segoe UI", 12!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-		Me.txtUsername.Location = New System.Drawing.Point(100, 12)
+		Me.txtUsername.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+		Me.txtUsername.Location = New System.Drawing.Point(90, 12)
 		Me.txtUsername.Name = "txtUsername"
-		Me.txtUsername.Size = New System.Drawing.Size(272, 29)
+		Me.txtUsername.Size = New System.Drawing.Size(242, 25)
 		Me.txtUsername.TabIndex = 1
 		'
 		'label2
 		'
 		Me.label2.AutoSize = true
-		Me.label2.Font = New System.Drawing.Font("Segoe UI", 12!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-		Me.label2.Location = New System.Drawing.Point(16, 50)
+		Me.label2.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+		Me.label2.Location = New System.Drawing.Point(15, 46)
 		Me.label2.Name = "label2"
 		Me.label2.Text = "Password"
 		'
 		'txtPassword
 		'
-		Me.txtPassword.Font = New System.Drawing.Font("Segoe UI", 12!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-		Me.txtPassword.Location = New System.Drawing.Point(100, 47)
+		Me.txtPassword.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+		Me.txtPassword.Location = New System.Drawing.Point(90, 43)
 		Me.txtPassword.Name = "txtPassword"
-		Me.txtPassword.Size = New System.Drawing.Size(272, 29)
+		Me.txtPassword.Size = New System.Drawing.Size(242, 25)
 		Me.txtPassword.TabIndex = 2
 		Me.txtPassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
 		'
 		'btnLogin
 		'
 		Me.btnLogin.Font = New System.Drawing.Font("Segoe UI Semibold", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-		Me.btnLogin.Location = New System.Drawing.Point(150, 84)
+		Me.btnLogin.Location = New System.Drawing.Point(110, 80)
 		Me.btnLogin.Name = "btnLogin"
 		Me.btnLogin.Size = New System.Drawing.Size(108, 28)
 		Me.btnLogin.TabIndex = 3
@@ -82,7 +82,7 @@ Partial Class FRMLOGIN
 		'btnCancel
 		'
 		Me.btnCancel.Font = New System.Drawing.Font("Segoe UI Semibold", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-		Me.btnCancel.Location = New System.Drawing.Point(264, 84)
+		Me.btnCancel.Location = New System.Drawing.Point(224, 80)
 		Me.btnCancel.Name = "btnCancel"
 		Me.btnCancel.Size = New System.Drawing.Size(108, 28)
 		Me.btnCancel.TabIndex = 4
@@ -95,7 +95,7 @@ Partial Class FRMLOGIN
 		'
 		Me.AutoScaleDimensions = New System.Drawing.SizeF(6!, 13!)
 		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-		Me.ClientSize = New System.Drawing.Size(384, 140)
+		Me.ClientSize = New System.Drawing.Size(344, 130)
 		Me.ControlBox = false
 		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
 		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
