@@ -29,6 +29,11 @@ Public Module Helpers
     Public Sub Fresh()
         Dim dir As String = "/tmp/taxitests"
         Directory.CreateDirectory(dir)
+        ' The previous test's databases go first; the pool lets go of their connections.
+        FbConnection.ClearAllPools()
+        For Each old As String In Directory.GetFiles(dir, "*.fdb")
+            File.Delete(old)
+        Next
         counter += 1
         Dim stamp As String = Process.GetCurrentProcess.Id & "_" & counter
         MainDb = Path.Combine(dir, "main" & stamp & ".fdb")
