@@ -40,8 +40,7 @@ Public Module Helpers
         InvDb = Path.Combine(dir, "inv" & stamp & ".fdb")
         Create(MainDb, "main.sql")
         Create(InvDb, "inventory.sql")
-        Dim s As ApplicationSettingsBase = GetType(MainForm).Assembly.GetType("Taxi_Management_System.My.MySettings") _
-            .GetProperty("Default").GetValue(Nothing)
+        Dim s As ApplicationSettingsBase = ProgramSettings()
         s("dbserver") = "localhost"
         s("dbport") = 3050
         s("dbpath") = MainDb
@@ -59,6 +58,12 @@ Public Module Helpers
         Failure = Nothing
         Opened = 0
     End Sub
+
+    ''' <summary>The program's My.Settings, which is Friend to its own assembly.</summary>
+    Public Function ProgramSettings() As ApplicationSettingsBase
+        Return GetType(MainForm).Assembly.GetType("Taxi_Management_System.My.MySettings") _
+            .GetProperty("Default").GetValue(Nothing)
+    End Function
 
     Private Sub Create(file As String, script As String)
         FbConnection.CreateDatabase(ConnString(file), 8192, False, True)

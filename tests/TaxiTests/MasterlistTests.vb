@@ -90,8 +90,7 @@ Public Class MasterlistTests
             Expect("OK")
             Press(s, "btnSetBalance")
         End Using
-        Dim settings = CType(GetType(MainForm).Assembly.GetType("Taxi_Management_System.My.MySettings") _
-            .GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim settings = ProgramSettings()
         Assert.Equal("US Letter", settings("otherpaper"))
         Assert.Equal("PDF", settings("otherprinter"))
         Assert.Equal("METRO CABS", Scalar("SELECT COMPNAME FROM TBLCOMPANY"))

@@ -14,8 +14,7 @@ Public Class StartTests
     <Fact>
     Public Sub AnUnreachableDatabaseOpensTheConnectionScreenFirst()
         Fresh()
-        Dim settings = CType(GetType(MainForm).Assembly.GetType("Taxi_Management_System.My.MySettings") _
-            .GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim settings = ProgramSettings()
         Dim good As String = MainDb
         settings("dbpath") = "/nowhere/missing.fdb"
         Expect(Sub(f)
