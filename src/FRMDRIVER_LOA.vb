@@ -284,6 +284,7 @@ Public Partial Class FRMDRIVER_LOA
 		txtDriver.Tag = CInt(row("DID"))
 		' The driver tag must be set before these dates, because a start date change fires the
 		' dispatch query that reads txtDriver.Tag.
+		dt.Value = CDate(row("LOADATE"))
 		dtStart.Value = CDate(row("STARTDATE"))
 		dtEnd.Value = CDate(row("ENDDATE"))
 		

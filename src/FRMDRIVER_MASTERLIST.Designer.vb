@@ -288,6 +288,7 @@ Partial Class FRMDRIVER_MASTERLIST
         Me.btnDelete.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.btnDelete.UseVisualStyleBackColor = True
         Me.btnDelete.Visible = False
+        AddHandler Me.btnDelete.Click, AddressOf Me.BtnDeleteClick
         '
         'btnPrint
         '

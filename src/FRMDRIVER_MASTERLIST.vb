@@ -265,6 +265,16 @@ Public Partial Class FRMDRIVER_MASTERLIST
         End If
     End Sub
     
+    Sub BtnDeleteClick(sender As Object, e As EventArgs)
+        If dg.SelectedRows.Count < 1 Then Exit Sub
+        If MsgBox("Deleting LOA record. Continue?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Nothing) <> MsgBoxResult.Yes Then Exit Sub
+        Dim sql As New SQLControls
+        sql.InitConnection
+        sql.AddParam("@LOAID", CInt(dg.SelectedCells(0).Value), DbType.Int32)
+        sql.ExecuteQuery("DELETE FROM TBLDRIVER_LOA WHERE LOAID = @LOAID")
+        loadLOA()
+    End Sub
+    
     Sub BtnPrintClick(sender As Object, e As EventArgs)
         If cmbType.SelectedIndex = 0 Then
             ' The rubber column matches the Fill column: 1 is Driver Name in the masterlist and 3

@@ -81,6 +81,7 @@ Public Class FRMVAULT
         frm.isEdit = False
         If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
             updateVault()
+            loadData()
         End If
     End Sub
 

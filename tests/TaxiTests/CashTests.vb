@@ -78,8 +78,8 @@ Public Class CashTests
                    End Sub, "OK")
             Press(v, "btnDeposit")
             Assert.Equal("Please specify the bank.", Said.Single)
-            v.loadData()
             Assert.Empty(Cells(v))
+            Assert.Equal("0.00", Ctl(Of Label)(v, "lbAmt").Text)
         End Using
         Dim dep As DataRow = Q("SELECT * FROM TBLDEPOSIT").Rows(0)
         Assert.Equal("METROBANK", dep("DEPBANK"))

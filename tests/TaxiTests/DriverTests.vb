@@ -150,17 +150,20 @@ Public Class DriverTests
     End Sub
 
     <Fact>
-    Public Sub LoaViewListsLeavesAndEditKeepsTheApprover()
+    Public Sub LoaViewEditKeepsApproverAndDateAndDeleteRemovesOnlyTheLeave()
         Fresh()
         Approvers()
         Q("INSERT INTO TBLDRIVERS (DID, DNAME) VALUES (4, 'DANTE')")
-        Q("INSERT INTO TBLDRIVER_LOA VALUES (7, 'F-7', 4, @p0, @p0, @p1, 0, 'REST', 1, 2)", Today, Today.AddDays(3))
+        Q("INSERT INTO TBLDRIVER_LOA VALUES (7, 'F-7', 4, @p2, @p0, @p1, 0, 'REST', 1, 2)", Today, Today.AddDays(3), Today.AddDays(-5))
+        Q("INSERT INTO TBLDRIVER_LOA VALUES (8, 'F-8', 4, @p0, @p0, @p0, 0, 'TRIP', 1, 0)", Today.AddDays(9))
         Using m As New FRMDRIVER_MASTERLIST
             m.Show()
             Ctl(Of ComboBox)(m, "cmbType").SelectedIndex = 1
             Press(m, "btnView")
-            Dim row As String() = Cells(m).Single
+            Dim row As String() = Cells(m).First
             Assert.Equal({"7", "F-7", "DANTE", "REST"}, {row(0), row(1), row(3), row(7)})
+            Press(m, "btnDelete")
+            Assert.Equal(0, Opened)
             SelectRow(m, 0)
             Key(m, Keys.F6)
             Assert.Equal(0, Opened)
@@ -170,10 +173,18 @@ Public Class DriverTests
                        Press(f, "btnSave")
                    End Sub, "Yes")
             Press(m, "btnEdit")
+            Dim loa As DataRow = Q("SELECT REASON, RCVDBY, APPBY, LOADATE FROM TBLDRIVER_LOA WHERE LOAID = 7").Rows(0)
+            Assert.Equal("REST DAYS", loa("REASON"))
+            Assert.Equal(1, CInt(loa("RCVDBY")))
+            Assert.Equal(2, CInt(loa("APPBY")))
+            Assert.Equal(Today.AddDays(-5), CDate(loa("LOADATE")))
+            Expect("No", "Yes")
+            Press(m, "btnDelete")
+            Assert.Equal(2, Cells(m).Count)
+            Press(m, "btnDelete")
+            Assert.Equal("8", Cells(m).Single()(0))
         End Using
-        Dim loa As DataRow = Q("SELECT REASON, RCVDBY, APPBY FROM TBLDRIVER_LOA").Rows(0)
-        Assert.Equal("REST DAYS", loa("REASON"))
-        Assert.Equal(1, CInt(loa("RCVDBY")))
-        Assert.Equal(2, CInt(loa("APPBY")))
+        Assert.Equal(8, CInt(Scalar("SELECT LOAID FROM TBLDRIVER_LOA")))
+        Assert.Equal("DANTE", Scalar("SELECT DNAME FROM TBLDRIVERS"))
     End Sub
 End Class
