@@ -144,6 +144,7 @@ Public Partial Class FRMACCIDENT_REPORT
 
 		dg.Rows.Clear()
 		dg1.Rows.Clear()
+		calc()
 		rbNo.Checked = True
 
 		cmbApp.SelectedIndex = 0
@@ -206,21 +207,21 @@ Public Partial Class FRMACCIDENT_REPORT
 		End If
 
 		' Position 0 is the "- SELECT -" placeholder added in loadAdmin. Any other stored approver
-		' id is applied directly as a list position, not looked up by key.
+		' id is looked up by key through SelectedValue.
 		If CInt(row("PREPBY")) <> 0 Then
-			cmbPrep.SelectedIndex = CInt(row("PREPBY"))
+			cmbPrep.SelectedValue = CInt(row("PREPBY"))
 		Else
 			cmbPrep.SelectedIndex = 0
 		End If
 
 		If CInt(row("CHECKBY")) <> 0 Then
-			cmbChecked.SelectedIndex = CInt(row("CHECKBY"))
+			cmbChecked.SelectedValue = CInt(row("CHECKBY"))
 		Else
 			cmbChecked.SelectedIndex = 0
 		End If
 
 		If CInt(row("APPBY")) <> 0 Then
-			cmbApp.SelectedIndex = CInt(row("APPBY"))
+			cmbApp.SelectedValue = CInt(row("APPBY"))
 		Else
 			cmbApp.SelectedIndex = 0
 		End If
@@ -316,6 +317,7 @@ Public Partial Class FRMACCIDENT_REPORT
 										 "WHERE ACCID = @ACCID")
 
 		If sql.ds.Tables(0).Rows.Count < 1 Then
+			calc()
 			Exit Sub
 		End If
 
@@ -545,17 +547,23 @@ Public Partial Class FRMACCIDENT_REPORT
 		' appears in each statement. Keep that order if either statement changes.
 		If isEdit Then sql.AddParam("@ACCID", accid, DbType.Int32)
 
+		Dim saved As Boolean
 		If isEdit Then
-			sql.ExecuteQuery("UPDATE TBLACCIDENT Set UID = @UID, DID = @DID, ACCDATE = @ACCDATE, ACCTIME = @ACCTIME, " & vbTab & vbTab & vbTab & vbTab & _
+			saved = sql.ExecuteQuery("UPDATE TBLACCIDENT Set UID = @UID, DID = @DID, ACCDATE = @ACCDATE, ACCTIME = @ACCTIME, " & vbTab & vbTab & vbTab & vbTab & _
 					  "ISPOLICENOTIFIED = @ISPOLICENOTIFIED, ACCLOC = @ACCLOC, ACCDESC = @ACCDESC, " & vbTab & vbTab & vbTab & vbTab & _
 					  "ACCNOTE = @ACCNOTE, PREPBY = @PREPBY, CHECKBY = @CHECKBY, APPBY = @APPBY, " & vbTab & vbTab & vbTab & vbTab & _
 					  "ADNAME = @ADNAME, ADPLATE = @ADPLATE, ISCHARGEDRIVER = @ISCHARGEDRIVER, ISCHARGEADVERSARY = @ISCHARGEADVERSARY " & vbTab & vbTab & vbTab & vbTab & _
 					  "WHERE ACCID = @ACCID")
 		Else
-			sql.ExecuteQuery("INSERT INTO TBLACCIDENT (ACCID, UID, DID, ACCDATE, ACCTIME, ISPOLICENOTIFIED, " & vbTab & vbTab & vbTab & vbTab & _
+			saved = sql.ExecuteQuery("INSERT INTO TBLACCIDENT (ACCID, UID, DID, ACCDATE, ACCTIME, ISPOLICENOTIFIED, " & vbTab & vbTab & vbTab & vbTab & _
 					  "ACCLOC, ACCDESC, ACCNOTE, PREPBY, CHECKBY, APPBY, ADNAME, ADPLATE, ISCHARGEDRIVER, ISCHARGEADVERSARY) " & vbTab & vbTab & vbTab & vbTab & _
 					  "VALUES(@ACCID, @UID, @DID, @ACCDATE, @ACCTIME, @ISPOLICENOTIFIED, " & vbTab & vbTab & vbTab & vbTab & _
 					  "@ACCLOC, @ACCDESC, @ACCNOTE, @PREPBY, @CHECKBY, @APPBY, @ADNAME, @ADPLATE, @ISCHARGEDRIVER, @ISCHARGEADVERSARY)")
+		End If
+
+		If Not saved Then
+			MsgBox(sql.errexception)
+			Exit Sub
 		End If
 
 		Me.saveDB(accid)
@@ -700,18 +708,18 @@ Public Partial Class FRMACCIDENT_REPORT
 	Public Sub Dg1KeyDown(sender As Object, e As KeyEventArgs)
 		Select Case e.KeyCode
 
-			' Recomputes the totals when Delete is pressed in the disbursement grid.
+			' Recomputes the totals once the grid has handled Delete in the disbursement grid.
 			Case Keys.Delete
-				calc()
+				Me.BeginInvoke(New MethodInvoker(AddressOf calc))
 		End Select
 	End Sub
 	
 	Public Sub DgKeyDown(sender As Object, e As KeyEventArgs)
 		Select Case e.KeyCode
 
-			' Recomputes the totals when Delete is pressed in the job order grid.
+			' Recomputes the totals once the grid has handled Delete in the job order grid.
 			Case Keys.Delete
-				calc()
+				Me.BeginInvoke(New MethodInvoker(AddressOf calc))
 		End Select
 	End Sub
 	
