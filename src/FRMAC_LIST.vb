@@ -19,7 +19,10 @@ Public Partial Class FRMAC_LIST
 	Sub loadData()
 		Dim sql As New SQLControls
 		sql.InitConnection()
-		sql.ReadQuery("SELECT * FROM TBLAC_LIST")
+		If sql.ReadQuery("SELECT * FROM TBLAC_LIST") = False Then
+			MsgBox("Error " & sql.errexception, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical)
+			Exit Sub
+		End If
 		dg.DataSource = sql.ds.Tables(0)
 		' Relies on SELECT * returning the ID first and the model second.
 		With dg.Columns(0)
