@@ -95,7 +95,7 @@ Public Partial Class FRMAC_MAINTENANCE
 	End Sub
 	
 	Sub findAC()
-		Dim frm As New FRMSEARCH
+		Using frm As New FRMSEARCH
 		With frm
 			.src = "ac"
 			' Cancelling the search keeps the current model.
@@ -108,5 +108,6 @@ Public Partial Class FRMAC_MAINTENANCE
 			txtModel.Text = sql.ds.Tables(0).Rows(0)("ACMODEL").ToString
 			txtModel.Tag = frm.id
 		End With
+		End Using
 	End Sub
 End Class
