@@ -87,7 +87,7 @@ Public Partial Class FRMCASH_EQUIVALENT
 		_SQL.InitConnection()
 		_SQL.AddParam("@DATE1",dt.Value.ToShortDateString,DbType.DAte)
 		_SQL.AddParam("@DATE2",dateadd(DateInterval.Day,1,dt.Value).ToShortDateString,DbType.DAte)
-		_SQL.ReadQuery("SELECT SUM(REMITAMT) AMT FROM TBLREMITTANCES WHERE REMITDATE BETWEEN @DATE1 AND @DATE2")
+		_SQL.ReadQuery("SELECT SUM(REMITAMT) AMT FROM TBLREMITTANCES WHERE REMITDATE >= @DATE1 AND REMITDATE < @DATE2")
 		' SUM returns NULL when no rows match, and that case is shown as zero.
 		If Not isdbnull(_SQL.ds.Tables(0).rows(0)("AMT")) Then
 			dg.Rows(1).Cells(1).Value = cfrmt(CDbl(_SQL.ds.Tables(0).rows(0)("AMT")))
@@ -175,7 +175,7 @@ Public Partial Class FRMCASH_EQUIVALENT
 		_SQL.InitConnection()
 		_SQL.AddParam("@DATE1",dt.Value.ToShortDateString,DbType.DAte)
 		_SQL.AddParam("@DATE2",dateadd(DateInterval.Day,1,dt.Value).ToShortDateString,DbType.DAte)
-		_SQL.ReadQuery("SELECT SUM(REMITAMT) AMT FROM TBLREMITTANCES WHERE REMITDATE BETWEEN @DATE1 AND @DATE2")
+		_SQL.ReadQuery("SELECT SUM(REMITAMT) AMT FROM TBLREMITTANCES WHERE REMITDATE >= @DATE1 AND REMITDATE < @DATE2")
 		If Not isdbnull(_SQL.ds.Tables(0).rows(0)("AMT")) Then
 			dg2.Rows(0).Cells(1).Value = cfrmt(CDbl(_SQL.ds.Tables(0).rows(0)("AMT")))
 		Else
@@ -433,6 +433,9 @@ Public Partial Class FRMCASH_EQUIVALENT
 				lbCol.ForeColor = Color.White
 				lbDenom.ForeColor = Color.White
 			End If
+		Else
+			lbCol.ForeColor = Color.White
+			lbDenom.ForeColor = Color.White
 		End If
 	End Sub
 	Sub TxtVaultClick(sender As System.Object, e As System.EventArgs)
