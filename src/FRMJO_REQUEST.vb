@@ -101,7 +101,7 @@ Public Partial Class FRMJO_REQUEST
 		' JOTIMEIN must be added here, in the column list and in the value list under the same
 		' flag, or the statement and its parameters will not match.
 		If (iAutoCheckIn) Then
-			sql.AddParam("@JOTIMEIN", Now, DbType.Date)
+			sql.AddParam("@JOTIMEIN", Now, DbType.DateTime)
 		End If
 		
 		Dim sSQL As String = "INSERT INTO TBLTAXI_JOBORDER (JOID, JOFORMNO, UID, DID, MID, COMPLAIN, JODATESCHED, APPBY"
