@@ -147,7 +147,7 @@ Public Partial Class FRMJO_VIEW
 	''' Text shows its number and plate.
 	''' </summary>
 	Sub findUnit
-	    Dim f As New FRMSEARCH
+	    Using f As New FRMSEARCH
 		f.src = "unit"
 		If f.ShowDialog<>DialogResult.OK Then
 			Return
@@ -158,6 +158,7 @@ Public Partial Class FRMJO_VIEW
 		sql.ReadQuery("SELECT UNUM||' '||UPLATE TAXI FROM TBLTAXIUNITS WHERE UID = @UID")
 		txtUnit.Text = sql.ds.Tables(0).Rows(0).Item("TAXI").ToString
 		txtUnit.Tag = f.id 
+		End Using
 	End Sub
 	Sub BtnNewClick(sender As Object, e As EventArgs)
 	    newJO
