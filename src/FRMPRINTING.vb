@@ -178,7 +178,7 @@ Partial Public Class FRMPRINTING
                 If dg.Columns(col).DefaultCellStyle.Format = "N2" Then
                     cellText = cfrmt(cellText)
                 End If
-                If dg.Columns(col).DefaultCellStyle.Format = "MM/dd/yyyy" Then
+                If dg.Columns(col).DefaultCellStyle.Format = "MM/dd/yyyy" AndAlso cellText <> "" Then
                     cellText = CDate(cellText).ToShortDateString
                 End If
                 If cbGrid.Checked = True Then
@@ -353,7 +353,7 @@ Partial Public Class FRMPRINTING
                 If dg.Columns(col).DefaultCellStyle.Format = "N2" Then
                     cellText = cfrmt(cellText)
                 End If
-                If dg.Columns(col).DefaultCellStyle.Format = "MM/dd/yyyy" Then
+                If dg.Columns(col).DefaultCellStyle.Format = "MM/dd/yyyy" AndAlso cellText <> "" Then
                     cellText = CDate(cellText).ToShortDateString
                 End If
                 If cbGrid.Checked = True Then
@@ -377,7 +377,7 @@ Partial Public Class FRMPRINTING
             If yPos > e.PageBounds.Height - botmargin Then
                 e.Graphics.DrawString(pageNumber & " - " & MaxPage, New Font(fontDefault, 8), drawBrush, e.PageBounds.Width - rightmargin, yPos + 10, frmtRight)
                 e.Graphics.DrawString("jsreport " & userfullname & " " & Now().ToString, New Font(fontDefault, 8), drawBrush, leftmargin, yPos + 10, frmtLeft)
-                e.HasMorePages = True
+                e.HasMorePages = pageNumber < pd.PrinterSettings.ToPage
                 Return
             End If
         Next
@@ -565,9 +565,9 @@ Partial Public Class FRMPRINTING
                 Return
             End If
         End If
-        ' pageNumber still holds the count left by the last preview run. That count is the total
-        ' page count, printed as "n - MaxPage" on every page.
-        MaxPage = pageNumber
+        ' The page selector's maximum holds the count left by the last preview run. That count is
+        ' the total page count, printed as "n - MaxPage" on every page.
+        MaxPage = CInt(nudPreview.Maximum)
         PrintDoc()
     End Sub
 
@@ -596,7 +596,7 @@ Partial Public Class FRMPRINTING
         Else
             pd.PrinterSettings.ToPage = txtTo.Text
         End If
-        If pd.PrinterSettings.FromPage = 1 Then
+        If pd.PrinterSettings.FromPage <= 1 Then
             currentRow = 0
             pageNumber = 0
         Else
