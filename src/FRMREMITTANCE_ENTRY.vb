@@ -144,6 +144,9 @@ Public Partial Class FRMREMITTANCE_ENTRY
 		End If
 		If cbAR.Checked Then
 			isAR(remID)
+		ElseIf isEdit Then
+			sql.AddParam("@REMITID",remID, DbType.Int32)
+			sql.ExecuteQuery("DELETE FROM TBLAR WHERE REMITID = @REMITID")
 		End If
 		clearFields()
 		Me.Close
