@@ -82,20 +82,20 @@ Public Partial Class FRMREPORTS
 			sql.AddParam("@date", dt1.Value,DbType.Date)
 			q += "WHERE REMITDATE >= @date "
 		ElseIf cb2.Checked = True Then
-			' The short date string drops the time of day. The upper bound is the next day, so a
-			' pick of 03/15 gives BETWEEN 03/15 AND 03/16, which includes both days.
+			' The short date string drops the time of day. The upper bound is the next day and is
+			' excluded, so a pick of 03/15 takes 03/15 only.
 			sql.AddParam("@date1", dt1.Value.ToShortDateString, DbType.Date)	
 			sql.AddParam("@date2", DateAdd(DateInterval.Day,1,dt1.Value).ToShortDateString, DbType.Date)					
-			q += "WHERE REMITDATE BETWEEN @date1 and @date2 "
+			q += "WHERE REMITDATE >= @date1 and REMITDATE < @date2 "
 		ElseIf cb3.Checked = True Then
 			sql.AddParam("@date1", dt1.Value.ToShortDateString, DbType.Date)	
 			sql.AddParam("@date2", DateAdd(DateInterval.Day,1,dt1.Value).ToShortDateString, DbType.Date)				
-			q += "WHERE REMITDATE BETWEEN @date1 and @date2 "
+			q += "WHERE REMITDATE >= @date1 and REMITDATE < @date2 "
 		ElseIf cb4.Checked = True Then
 			sql.AddParam("@date1", dt1.Value.ToShortDateString, DbType.Date)	
-			' The range end is dt2 plus one day, and BETWEEN includes it.
+			' The range end is dt2 plus one day, and the range stops before it.
 			sql.AddParam("@date2", DateAdd(DateInterval.Day,1,dt2.Value).ToShortDateString, DbType.Date)				
-			q += "WHERE REMITDATE BETWEEN @date1 and @date2 "
+			q += "WHERE REMITDATE >= @date1 and REMITDATE < @date2 "
 		End If
 		sql.ReadQuery(q)
 		dg.DataSource = sql.ds.Tables(0)
