@@ -116,12 +116,20 @@ Public Partial Class FRMSETTINGS
 		Dim sql As New SQLControls
 		sql.InitConnection
 		
-		' Cash on hand is written before the cash-in-bank text is converted.
-		sql.AddParam("@AMT", CDbl(txtCOH.Text), DbType.Double)
+		' Both amounts are converted before either is written.
+		Dim coh, cib As Double
+		Try
+			coh = CDbl(txtCOH.Text)
+			cib = CDbl(txtCIB.Text)
+		Catch
+			MsgBox("Please enter valid amounts.", MsgBoxStyle.Exclamation)
+			Exit Sub
+		End Try
+		sql.AddParam("@AMT", coh, DbType.Double)
 		sql.AddParam("@DATE", Now, DbType.Date)
 		sql.ExecuteQuery("UPDATE TBLBEG_COH SET COHAMT = @AMT, SETDATE = @DATE WHERE COHID = 1")
 		
-		sql.AddParam("@AMT", CDbl(txtCIB.Text), DbType.Double)
+		sql.AddParam("@AMT", cib, DbType.Double)
 		sql.AddParam("@DATE", Now, DbType.Date)
 		sql.ExecuteQuery("UPDATE TBLBEG_CIB SET CIBAMT = @AMT, SETDATE = @DATE WHERE CIBID = 1")
 		
