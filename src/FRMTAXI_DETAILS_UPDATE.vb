@@ -80,7 +80,7 @@ Public Partial Class FRMTAXI_DETAILS_UPDATE
 			Me.txtBodyNum.Focus
 			
 			Exit Sub
-		ElseIf Me.cmbClass.SelectedIndex = 0 Then
+		ElseIf Me.cmbClass.SelectedIndex <= 0 Then
 			MsgBox("Please specify the classification.", MsgBoxStyle.Exclamation)
 			Exit Sub
 		End If
