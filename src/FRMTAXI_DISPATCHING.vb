@@ -60,17 +60,20 @@ Public Partial Class FRMTAXI_DISPATCHING
 			Exit Sub
 		End If
 		
-		If isDispatched(txtUnit.Tag, dt.Value) = True Then
-			Dim msg As String = "Unit is already dispatch on this date."
-			MsgBox(msg, MsgBoxStyle.Exclamation)
-			Exit Sub
-		End If
-		
-		If isDriverDispatched(txtDriver.Tag, dt.Value) = True Then
-			Dim msg As String = "Driver is already dispatch on this date."
-			MsgBox(msg, MsgBoxStyle.Exclamation)
-			Exit Sub
-		End If
+		Dim chkDay As Decimal
+		For chkDay = 0 To nudDays.Value - 1
+			If isDispatched(txtUnit.Tag, DateAdd(DateInterval.Day, chkDay, dt.Value)) = True Then
+				Dim msg As String = "Unit is already dispatch on this date."
+				MsgBox(msg, MsgBoxStyle.Exclamation)
+				Exit Sub
+			End If
+			
+			If isDriverDispatched(txtDriver.Tag, DateAdd(DateInterval.Day, chkDay, dt.Value)) = True Then
+				Dim msg As String = "Driver is already dispatch on this date."
+				MsgBox(msg, MsgBoxStyle.Exclamation)
+				Exit Sub
+			End If
+		Next
 		
 		If cbLOA.Checked = True Then
 			' Leave blocks dispatch only when the selected driver's name matches the assigned
