@@ -17,6 +17,11 @@ Public Partial Class FRMTAXI_STATUS
     End Sub
 
     Sub BtnUpdateClick(sender As Object, e As EventArgs)
+        If cmbUpdate.SelectedItem Is Nothing Then
+            MsgBox("Please select a status.", MsgBoxStyle.Exclamation)
+            Return
+        End If
+
         Dim sql As New SQLControls
         sql.InitConnection()
 
