@@ -121,7 +121,7 @@ Public Partial Class FRMUSER_MANAGE
 		End If
 		With FRMUSERS_CHANGEPASSWORD
 			.id = CInt(dg.SelectedCells(0).Value)
-			.uname = dg.SelectedCells(4).Value.ToString
+			.uname = dg.SelectedCells(1).Value.ToString
 			.ShowDialog()
 		End With
 	End Sub
