@@ -49,8 +49,9 @@ Public Partial Class FRMINVENTORY
     ''' Draws a one-pixel bottom border under the filter panel.
     ''' </summary>
     Sub Panel4Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs)      
-        Dim borderPen As Pen = New Pen(Color.DimGray, 1)
-        e.Graphics.DrawLine(borderPen, 0, panel4.Height - 1, panel4.Width, panel4.Height - 1)
+        Using borderPen As Pen = New Pen(Color.DimGray, 1)
+            e.Graphics.DrawLine(borderPen, 0, panel4.Height - 1, panel4.Width, panel4.Height - 1)
+        End Using
     End Sub
     
     Sub FRMINVENTORYResize(sender As Object, e As EventArgs)
