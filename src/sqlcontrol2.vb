@@ -57,11 +57,13 @@ Public Class SQLControl2
         Dim qry As String = "SELECT IIF(MAX(" & col & ") IS NULL, 0, MAX(" & col & ")) FROM " & tbl
 
         conn.Open()
-        cmd = New FbCommand(qry, conn)
+        Try
+            cmd = New FbCommand(qry, conn)
 
-        id = cmd.ExecuteScalar
-
-        conn.Close()
+            id = cmd.ExecuteScalar
+        Finally
+            conn.Close()
+        End Try
 
         Return id + 1
     End Function
@@ -70,8 +72,7 @@ Public Class SQLControl2
         Try
             conn.Open()
             cmd = New FbCommand(query, conn)
-            ' Only name and value are copied, so AddParam's DbType does not reach the command.
-            params.ForEach(Sub(x) cmd.Parameters.AddWithValue(x.ParameterName, x.Value))
+            params.ForEach(Sub(x) cmd.Parameters.AddWithValue(x.ParameterName, x.Value).DbType = x.DbType)
             params.Clear()
 
             da = New FbDataAdapter(cmd)
@@ -92,7 +93,7 @@ Public Class SQLControl2
         Try
             conn.Open()
             cmd = New FbCommand(query, conn)
-            params.ForEach(Sub(x) cmd.Parameters.AddWithValue(x.ParameterName, x.Value))
+            params.ForEach(Sub(x) cmd.Parameters.AddWithValue(x.ParameterName, x.Value).DbType = x.DbType)
             params.Clear()
 
             cmd.ExecuteNonQuery()
