@@ -57,11 +57,13 @@ Public Class SQLControls
         Dim qry As String = "SELECT IIF(MAX(" & col & ") IS NULL, 0, MAX(" & col & ")) FROM " & tbl
 
         conn.Open()
-        cmd = New FbCommand(qry, conn)
+        Try
+            cmd = New FbCommand(qry, conn)
 
-        id = cmd.ExecuteScalar
-
-        conn.Close()
+            id = cmd.ExecuteScalar
+        Finally
+            conn.Close()
+        End Try
 
         Return id + 1
     End Function
@@ -70,7 +72,7 @@ Public Class SQLControls
         Try
             conn.Open()
             cmd = New FbCommand(query, conn)
-            params.ForEach(Sub(x) cmd.Parameters.AddWithValue(x.ParameterName, x.Value))
+            params.ForEach(Sub(x) cmd.Parameters.AddWithValue(x.ParameterName, x.Value).DbType = x.DbType)
             ' Cleared straight after copying so queued values never reach a later statement.
             params.Clear()
 
@@ -93,7 +95,7 @@ Public Class SQLControls
         Try
             conn.Open()
             cmd = New FbCommand(query, conn)
-            params.ForEach(Sub(x) cmd.Parameters.AddWithValue(x.ParameterName, x.Value))
+            params.ForEach(Sub(x) cmd.Parameters.AddWithValue(x.ParameterName, x.Value).DbType = x.DbType)
             params.Clear()
 
             cmd.ExecuteNonQuery()
