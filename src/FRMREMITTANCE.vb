@@ -70,21 +70,20 @@ Public Partial Class FRMREMITTANCE
 			elseIf cb2.Checked then
 				s.AddParam("@date1", dt1.value.toshortdatestring(), DbType.Date)
 				s.AddParam("@date2", dateAdd(DateInterval.Day, 1, dt1.value).toshortdatestring(), DbType.Date)
-				' The upper bound is the next day, so later times in the chosen day still match.
-				' BETWEEN is inclusive, so a remittance stamped exactly at the next midnight is
-				' counted too.
-				q = q & "WHERE REMITDATE BETWEEN @date1 and @date2 "
+				' The upper bound is the next day and is excluded, so later times in the chosen day
+				' still match and the next day's do not.
+				q = q & "WHERE REMITDATE >= @date1 and REMITDATE < @date2 "
 				
 			elseIf cb3.Checked then
 				s.AddParam("@date1", dt1.value.toshortdatestring(), DbType.Date)
 				s.AddParam("@date2", dateAdd(DateInterval.Day, 1, dt1.value).toshortdatestring(), DbType.Date)
-				q = q & "WHERE REMITDATE BETWEEN @date1 and @date2 "
+				q = q & "WHERE REMITDATE >= @date1 and REMITDATE < @date2 "
 				
 			elseif cb4.Checked then
 				s.AddParam("@date1", dt1.value.toshortdatestring(), DbType.Date)
 				' The same next-day bound is applied to dt2, so the whole last day is included.
 				s.AddParam("@date2", dateAdd(DateInterval.Day, 1, dt2.value).toshortdatestring(), DbType.Date)
-				q = q & "WHERE REMITDATE BETWEEN @date1 and @date2 "
+				q = q & "WHERE REMITDATE >= @date1 and REMITDATE < @date2 "
 				
 			end if
 		end if
@@ -408,7 +407,7 @@ Public Partial Class FRMREMITTANCE
 		s.AddParam("@UID", ctype(dg.SelectedCells(12).Value, integer), DbType.Int32)
 		s.AddParam("@DATE1", Now.ToShortDateString, DbType.Date)
 		s.AddParam("@DATE2", DateAdd(DateInterval.Day, 1, Now).ToShortDateString, DbType.Date)
-		s.ReadQuery("SELECT * FROM TBLTAXI_JOBORDER WHERE UID = @UID AND JOTIMEIN BETWEEN @DATE1 AND @DATE2")
+		s.ReadQuery("SELECT * FROM TBLTAXI_JOBORDER WHERE UID = @UID AND JOTIMEIN >= @DATE1 AND JOTIMEIN < @DATE2")
 		
 		If s.ds.Tables(0).Rows.Count > 0 Then
 			dim dr as DataRow = s.ds.Tables(0).Rows(0)
