@@ -135,7 +135,7 @@ Partial Public Class FRMAC
     End Sub
 	
     Sub findAC()
-        Dim s As FRMSEARCH = New FRMSEARCH
+        Using s As FRMSEARCH = New FRMSEARCH
         s.src = "ac"
         If s.ShowDialog() <> DialogResult.OK Then Exit Sub
         Dim sql As SQLControls = New SQLControls
@@ -146,6 +146,7 @@ Partial Public Class FRMAC
         txtUnit.Text = sql.ds.Tables(0).Rows(0).Item("ACMODEL").ToString
         ' loadData filters by model only while Tag is set; BtnClearClick resets it to Nothing.
         txtUnit.Tag = s.id
+        End Using
     End Sub
 	
     Sub BtnPrintClick(sender As Object, e As EventArgs)

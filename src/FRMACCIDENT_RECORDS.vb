@@ -164,7 +164,7 @@ Public Partial Class FRMACCIDENT_RECORDS
 	End Sub
 	Sub findDriver()
 		
-		Dim frm as New FRMSEARCH()
+		Using frm as New FRMSEARCH()
 		
 		frm.src = "driver" 
 		if frm.showDialog() <> DialogResult.OK then
@@ -183,6 +183,7 @@ Public Partial Class FRMACCIDENT_RECORDS
 		txtDriver.Text = sql.ds.tables(0).Rows(0)("DNAME")
 		txtDriver.Tag = frm.id
 		
+		End Using
 	End Sub	
 	Sub BtnClearClick(sender As Object, e As EventArgs)
 		txtDriver.Text = "Driver [F2]"
@@ -198,7 +199,7 @@ Public Partial Class FRMACCIDENT_RECORDS
 	End Sub
 	Sub findUnit()
 		
-		Dim frm as New FRMSEARCH()
+		Using frm as New FRMSEARCH()
 		
 		frm.src = "unit" 
 		if frm.showDialog() <> DialogResult.OK then
@@ -214,6 +215,7 @@ Public Partial Class FRMACCIDENT_RECORDS
 		
 		txtUnit.Text = sql.ds.tables(0).Rows(0)("PLATE")
 		txtUnit.Tag = frm.id
+		End Using
 	End Sub	
 	
 

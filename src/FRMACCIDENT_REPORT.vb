@@ -371,7 +371,7 @@ Public Partial Class FRMACCIDENT_REPORT
     End Sub
 	
 	Sub findUnit()
-        Dim frm As New FRMSEARCH
+        Using frm As New FRMSEARCH
         frm.src = "unit"
         If frm.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
@@ -384,6 +384,7 @@ Public Partial Class FRMACCIDENT_REPORT
         txtPlate.Text = sql.ds.Tables(0).Rows(0)("PLATE").ToString
 		txtPlate.Tag = frm.id
 
+        End Using
     End Sub
 	
 	Public Sub BtnLookDriverClick(sender As Object, e As EventArgs)
@@ -391,7 +392,7 @@ Public Partial Class FRMACCIDENT_REPORT
     End Sub
 	
 	Sub findDriver()
-        Dim frm As New FRMSEARCH
+        Using frm As New FRMSEARCH
         frm.src = "driver"
         If frm.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
@@ -403,6 +404,7 @@ Public Partial Class FRMACCIDENT_REPORT
         txtDriver.Text = sql.ds.Tables(0).Rows(0)("DNAME").ToString
         txtDriver.Tag = frm.id
 
+        End Using
     End Sub
 	
 	Public Sub BtnAddClick(sender As Object, e As EventArgs)
@@ -411,7 +413,7 @@ Public Partial Class FRMACCIDENT_REPORT
             Exit Sub
         End If
 
-        Dim frm As New FRMSEARCH2
+        Using frm As New FRMSEARCH2
         frm.src = "jo"
         ' The search is given the selected unit's UID.
         frm.inID = CInt(txtPlate.Tag)
@@ -440,6 +442,7 @@ Public Partial Class FRMACCIDENT_REPORT
 		dg.ClearSelection()
 		calc()
 
+        End Using
     End Sub
 	
 	Public Sub BtnSelectDBClick(sender As Object, e As EventArgs)
@@ -448,7 +451,7 @@ Public Partial Class FRMACCIDENT_REPORT
             Exit Sub
         End If
 
-        Dim frm As New FRMSEARCH2
+        Using frm As New FRMSEARCH2
         frm.src = "db"
         frm.inID = CInt(txtPlate.Tag)
 
@@ -468,6 +471,7 @@ Public Partial Class FRMACCIDENT_REPORT
 		dg1.ClearSelection()
 		calc()
 
+        End Using
     End Sub
 	
 	Public Sub BtnSaveClick(sender As Object, e As EventArgs)

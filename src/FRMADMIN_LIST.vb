@@ -102,7 +102,8 @@ Public Partial Class FRMADMIN_LIST
     ''' Cancelling the search leaves the current name and filter unchanged.
     ''' </summary>
     Sub findAdmin()
-        With New FRMSEARCH
+        Using frm As New FRMSEARCH
+        With frm
             .src = "admin"
             If .ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
             Dim sql As SQLControls = New SQLControls()
@@ -112,6 +113,7 @@ Public Partial Class FRMADMIN_LIST
             txtAdmin.Text = sql.ds.Tables(0).Rows(0).Item("APPREALNAME").ToString()
             txtAdmin.Tag = .id
         End With
+        End Using
     End Sub
 
     Sub BtnClearClick(ByVal sender As Object, ByVal e As EventArgs)

@@ -120,7 +120,7 @@ Public Class FRMAR_PAYMENTS
 		findDriver
 	End Sub
 	Sub findDriver
-		Dim fAgent As New FRMSEARCH		
+		Using fAgent As New FRMSEARCH		
 		
 		fAgent.src = "driver"		
 		If fAgent.ShowDialog <> DialogResult.OK Then Exit Sub			
@@ -132,5 +132,6 @@ Public Class FRMAR_PAYMENTS
 			
 		txtDriver.Text = sql.ds.Tables(0).Rows(0).Item("DNAME").ToString
 		txtDriver.Tag = fAgent.id
+		End Using
 	End Sub
 End Class

@@ -290,7 +290,7 @@ Public Partial Class FRMAR_VIEW
 	End Sub
 	
 	Sub findDriver()
-		Dim f As New FRMSEARCH
+		Using f As New FRMSEARCH
 				
 		f.src = "driver"
 		If f.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
@@ -303,6 +303,7 @@ Public Partial Class FRMAR_VIEW
 		' A Tag that is not Nothing is what turns on the driver filter, and BtnClearClick resets
 		' it.
 		txtDriver.Tag = f.id
+		End Using
 	End Sub
 	
 	Sub Cb1CheckedChanged(sender As Object, e As EventArgs)

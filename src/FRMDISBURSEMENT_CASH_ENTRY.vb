@@ -592,7 +592,7 @@ Public Class FRMDISBURSEMENT_CASH_ENTRY
     End Sub
 
     Public Sub findPO()
-        Dim rfrm As New FRMSEARCH
+        Using rfrm As New FRMSEARCH
         rfrm.src = "po"
 
         If rfrm.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -625,13 +625,14 @@ Public Class FRMDISBURSEMENT_CASH_ENTRY
 
 
         End If
+        End Using
     End Sub
 
 
     Public Sub findDriver()
 
 
-        Dim rfrm As New FRMSEARCH
+        Using rfrm As New FRMSEARCH
         rfrm.src = "driver"
 
         If rfrm.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -653,6 +654,7 @@ Public Class FRMDISBURSEMENT_CASH_ENTRY
         End If
 
 
+        End Using
     End Sub
 
     Public Sub loadData()

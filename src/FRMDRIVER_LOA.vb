@@ -211,7 +211,7 @@ Public Partial Class FRMDRIVER_LOA
 	End Sub
 	
 	Sub findDriver()
-		Dim frm As New FRMSEARCH()
+		Using frm As New FRMSEARCH()
 		frm.src = "driver"
 		
 		If (frm.ShowDialog() = Windows.Forms.DialogResult.OK) Then
@@ -226,6 +226,7 @@ Public Partial Class FRMDRIVER_LOA
 			loadUnit()
 			activeDispatch()
 		End If
+		End Using
 	End Sub
 	
 	''' <summary>

@@ -236,7 +236,7 @@ Public Partial Class FRMDRIVER_MASTERLIST
     End Sub
     
     Sub findDriver()
-        Dim f As New FRMSEARCH
+        Using f As New FRMSEARCH
         f.src = "driver"
         If f.ShowDialog = DialogResult.OK Then
             Dim sql As New SQLControls
@@ -251,6 +251,7 @@ Public Partial Class FRMDRIVER_MASTERLIST
             ' Cancelling keeps the current driver filter.
             Exit Sub
         End If
+        End Using
     End Sub
     
     Sub BtnEditClick(sender As Object, e As EventArgs)

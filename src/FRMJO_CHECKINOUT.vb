@@ -140,13 +140,14 @@ Public Partial Class FRMJO_CHECKINOUT
 	
 	
 	Sub BtnAddItemClick(sender As Object, e As EventArgs)
-		Dim search As New FRMSEARCH
+		Using search As New FRMSEARCH
 		search.src = "item"
 		If search.ShowDialog = DialogResult.OK Then
 			Me.dg.Rows.Add(New String() {CStr(search.id), search.itemdesc, cfrmt(CDbl(search.itemcost))})
 			
 			Call calc
 		End If
+		End Using
 	End Sub
 	Sub BtnRemoveClick(sender As Object, e As EventArgs)
 		Dim isempty As Boolean = True
@@ -226,7 +227,7 @@ Public Partial Class FRMJO_CHECKINOUT
 		Call Me.findDriver()
 	End Sub
 	Sub findDriver()
-		Dim search As New FRMSEARCH
+		Using search As New FRMSEARCH
 		search.src = "driver"
 		If search.ShowDialog = DialogResult.OK Then
 			Dim sql As New SQLControls
@@ -236,13 +237,14 @@ Public Partial Class FRMJO_CHECKINOUT
 			Me.txtDriver.Text = sql.ds.Tables(0).Rows(0).Item("dname").ToString
 			Me.txtDriver.Tag = search.id
 		End If
+		End Using
 	End Sub
 	
 	Sub BtnUnitLookupClick(sender As Object, e As EventArgs)
 		Call Me.findUnit()
 	End Sub
 	Sub findUnit()
-		Dim search As New FRMSEARCH
+		Using search As New FRMSEARCH
 		search.src = "unit"
 		If search.ShowDialog = DialogResult.OK Then
 			Dim sql As New SQLControls
@@ -253,6 +255,7 @@ Public Partial Class FRMJO_CHECKINOUT
 			Me.txtUnit.Text = sql.ds.Tables(0).Rows(0).Item("UNITNUM").ToString
 			Me.txtUnit.Tag = search.id
 		End If
+		End Using
 	End Sub
 	
 	Sub BtnRemoveMechanicClick(sender As Object, e As EventArgs)
@@ -263,7 +266,7 @@ Public Partial Class FRMJO_CHECKINOUT
 		Call Me.findMechanic
 	End Sub
 	Sub findMechanic()
-		Dim search As New FRMSEARCH
+		Using search As New FRMSEARCH
 		search.src = "mechanic"
 		If search.ShowDialog = DialogResult.OK Then
 			Dim sql As New SQLControls
@@ -273,6 +276,7 @@ Public Partial Class FRMJO_CHECKINOUT
 			Me.txtMechanic.Text = sql.ds.Tables(0).Rows(0).Item("MNAME").ToString
 			Me.txtMechanic.Tag = search.id
 		End If
+		End Using
 	End Sub
 		
 	

@@ -137,7 +137,7 @@ Public Partial Class FRMJO_REQUEST
 	End Sub
 	
 	Sub findDriver()
-		Dim frm As New FRMSEARCH
+		Using frm As New FRMSEARCH
 		frm.src = "driver"
 		
 		If (frm.ShowDialog <> Windows.Forms.DialogResult.OK ) Then
@@ -152,6 +152,7 @@ Public Partial Class FRMJO_REQUEST
 		
 		txtDriver.Text = sql.ds.Tables(0).Rows(0).Item("dname").ToString
 		txtDriver.Tag = frm.id
+		End Using
 	End Sub
 	
 	Sub BtnUnitLookupClick(sender As Object, e As EventArgs)
@@ -159,7 +160,7 @@ Public Partial Class FRMJO_REQUEST
 	End Sub
 	
 	Sub findUnit()
-		Dim frm As New FRMSEARCH
+		Using frm As New FRMSEARCH
 		frm.src = "unit"
 		
 		If (frm.ShowDialog <> Windows.Forms.DialogResult.OK ) Then
@@ -174,6 +175,7 @@ Public Partial Class FRMJO_REQUEST
 		
 		txtUnit.Text = sql.ds.Tables(0).Rows(0).Item("UNITNUM").ToString
 		txtUnit.Tag = frm.id
+		End Using
 	End Sub
 	
 	Sub FRMJO_REQUESTKeyDown(sender As Object, e As KeyEventArgs)

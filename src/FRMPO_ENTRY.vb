@@ -35,11 +35,12 @@ Public Partial Class FRMPO_ENTRY
 	End Sub
 	
 	Sub BtnFindClick(sender As Object, e As EventArgs)
-		Dim f As New FRMSEARCH
+		Using f As New FRMSEARCH
 		f.src = "supplier"
 		If f.ShowDialog <> DialogResult.OK Then Exit Sub
 		txtSupplier.Text = getSupplierName(f.id)
 		txtSupplier.Tag = f.id
+		End Using
 	End Sub
 	
 	Sub BtnCloseClick(sender As Object, e As EventArgs)

@@ -171,7 +171,7 @@ Public Partial Class FRMPO_VIEW
 	End Sub
 	
 	Sub findSupplier()
-		Dim f As New FRMSEARCH
+		Using f As New FRMSEARCH
 		f.src = "supplier"
 		If f.ShowDialog <> DialogResult.OK Then Exit Sub
 		
@@ -184,6 +184,7 @@ Public Partial Class FRMPO_VIEW
 		' This assumes the id returned by the search still matches a supplier row.
 		txtSup.Text = sql.ds.Tables(0).Rows(0).Item("SUPNAME").ToString
 		txtSup.Tag = f.id
+		End Using
 	End Sub
 	
 	Sub calc()

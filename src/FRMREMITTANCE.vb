@@ -344,7 +344,7 @@ Public Partial Class FRMREMITTANCE
 	End Sub
 	
 	sub findDriver()
-		Dim frm as new FRMSEARCH
+		Using frm as new FRMSEARCH
 		frm.src = "driver"
 		
 		If frm.ShowDialog <> DialogResult.OK then
@@ -363,6 +363,7 @@ Public Partial Class FRMREMITTANCE
 		' The Tag, not the text, drives the driver filter in loadDispatch; Nothing means no
 		' filter.
 		txtDriver.Tag = frm.id
+		End Using
 	end sub
 	
 	Sub CmbTypeSelectedIndexChanged(sender As Object, e As EventArgs)
@@ -539,7 +540,7 @@ Public Partial Class FRMREMITTANCE
 	End Sub
 	
 	sub findUnit()
-		Dim frm As New FRMSEARCH
+		Using frm As New FRMSEARCH
 		frm.src = "unit"
 		
 		If frm.ShowDialog <> DialogResult.OK Then
@@ -552,6 +553,7 @@ Public Partial Class FRMREMITTANCE
 		s.ReadQuery("SELECT UNUM||' '||UPLATE TAXI FROM TBLTAXIUNITS WHERE UID = @UID")
 		Me.txtUnit.Text = s.ds.Tables(0).Rows(0)("TAXI").ToString
 		TxtUnit.Tag = frm.id
+		End Using
 	end sub
 	
 	Sub BtnClearUnitClick(sender As Object, e As EventArgs)
@@ -574,7 +576,7 @@ Public Partial Class FRMREMITTANCE
 	''' dispatch gets the new driver.
 	''' </summary>
 	sub changeDriver()
-		Dim frm As New FRMSEARCH
+		Using frm As New FRMSEARCH
 		frm.src = "driver"
 		
 		' driver search
@@ -593,6 +595,7 @@ Public Partial Class FRMREMITTANCE
 		s.AddParam("@DPID", CInt(dg.SelectedCells(0).Value), DbType.Int32)
 		s.ExecuteQuery("UPDATE TBLTAXI_DISPATCHING SET DID = @DID WHERE DPID = @DPID")
 		loadDispatch
+		End Using
 	End sub
 	#End Region
 	

@@ -189,7 +189,7 @@ Public Partial Class FRMREMITTANCE_ENTRY
 	End Sub
 	
 	Sub findRate()
-		Dim frm As New FRMSEARCH
+		Using frm As New FRMSEARCH
 		frm.src = "rate"
 		' Cancelling the lookup keeps the current rate.
 		If frm.ShowDialog <> DialogResult.OK Then
@@ -203,6 +203,7 @@ Public Partial Class FRMREMITTANCE_ENTRY
 		lbDesc.Text = sql.ds.Tables(0).Rows(0)("RATEDESC").ToString
 		txtAmount.Text = cfrmt(sql.ds.Tables(0).Rows(0)("RATEAMT"))
 		txtAmount.Tag = frm.id
+		End Using
 	End Sub
 	
 	Sub calc()

@@ -87,7 +87,7 @@ Public Partial Class FRMSUPPLIERS
         findSupplier
     End Sub
     Sub findSupplier()
-        Dim FRMSEARCH As New FRMSEARCH
+        Using FRMSEARCH As New FRMSEARCH
         'to seacrh a accounts
         FRMSEARCH.src = "supplier"
         ' Any result other than OK leaves the current text and filter unchanged.
@@ -105,6 +105,7 @@ Public Partial Class FRMSUPPLIERS
         'row(0) column(0); row = record : column = fieldName or number
         txtSup.Text = ql.ds.Tables(0).Rows(0)("SUPNAME").ToString
         txtSup.Tag = FRMSEARCH.id
+        End Using
     End Sub
     Sub BtnClearClick(sender As Object, e As EventArgs)
         txtSup.Text = "Supplier [F2]"

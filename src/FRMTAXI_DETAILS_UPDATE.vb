@@ -130,7 +130,7 @@ Public Partial Class FRMTAXI_DETAILS_UPDATE
 	End Sub
 	
 	Sub findDriver
-		Dim ws As New FRMSEARCH
+		Using ws As New FRMSEARCH
 		Dim row As DataRow
 		
 		ws.src = "driver"
@@ -147,6 +147,7 @@ Public Partial Class FRMTAXI_DETAILS_UPDATE
 		
 		Me.txtAssign.Text = row.Item("dname").ToString
 		Me.txtAssign.Tag = ws.id
+		End Using
 	End Sub
 	
 	Sub BtnClearClick(sender As Object, e As EventArgs)

@@ -117,7 +117,7 @@ Public Partial Class FRMTAXI_DISPATCHING
 	End Sub
 	
 	Sub findDriver()
-		Dim frm As New FRMSEARCH
+		Using frm As New FRMSEARCH
 		frm.src = "driver"
 		
 		' On cancel, the previously chosen driver is kept.
@@ -129,6 +129,7 @@ Public Partial Class FRMTAXI_DISPATCHING
 		dbc.ReadQuery("SELECT DID, DNAME FROM TBLDRIVERS WHERE DID = @ID")
 		txtDriver.Text = dbc.ds.Tables(0).Rows(0).Item("dname").ToString
 		txtDriver.Tag = frm.id
+		End Using
 	End Sub
 	
 	Sub BtnCancelClick(sender As Object, e As EventArgs)

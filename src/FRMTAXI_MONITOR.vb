@@ -281,7 +281,7 @@ Public Partial Class FRMTAXI_MONITOR
 	End Sub
 	Sub findUnit()
 		Dim res As DialogResult 
-		Dim search As New FRMSEARCH
+		Using search As New FRMSEARCH
 		
 		search.src = "unit"
 		res = search.ShowDialog
@@ -298,6 +298,7 @@ Public Partial Class FRMTAXI_MONITOR
 		' Rows(0) expects the search to return an existing UID; an empty result throws here.
 		txtUnit.Text = sqlDriverCon.ds.Tables(0).Rows(0)("TAXI").ToString
 		txtUnit.Tag = search.id
+		End Using
 	End Sub
 	Sub BtnPrintClick(sender As Object, e As EventArgs)
 		printing(2,1)

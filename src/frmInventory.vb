@@ -730,9 +730,8 @@ Public Partial Class FRMINVENTORY
     End Sub
     
     Sub itemLookUp()
-        Dim search As FRMSEARCH
+        Using search As FRMSEARCH = new FRMSEARCH
         
-        search = new FRMSEARCH
         search.src = "item"
         
         ' Only an OK result changes the part filter. Cancel keeps the current one.
@@ -750,6 +749,7 @@ Public Partial Class FRMINVENTORY
         ' Assumes the chosen id exists in TBLPARTS; an empty result throws here.
         txtItem.Text = sql.ds.Tables(0).Rows(0)("PDESC").ToString
         txtItem.Tag = search.id
+        End Using
     End Sub
     
     Sub BtnClearItemClick(sender As Object, e As EventArgs)
