@@ -53,4 +53,38 @@ Public Class AccidentTests
         Assert.Equal("1 1 1", String.Join(" ", Q("SELECT ACCID, LINE, DBID FROM TBLACCIDENT_DB").Rows(0).ItemArray))
         Assert.Equal("1 300 1", String.Join(" ", Q("SELECT DID, ARAMT, ACCID FROM TBLAR").Rows(0).ItemArray))
     End Sub
+
+    ''' <summary>
+    ''' Approver ids with a gap show the stored approvers, and the total follows a row deleted with
+    ''' the Delete key and then New.
+    ''' </summary>
+    <Fact>
+    Public Sub ApproversShowByIdAndTheTotalFollowsADeletedRowAndNew()
+        Fresh()
+        Q("INSERT INTO TBLAPPROVER (APPID, APPNAME, APPREALNAME) VALUES (1, 'rosa', 'ROSA REYES')")
+        Q("INSERT INTO TBLAPPROVER (APPID, APPNAME, APPREALNAME) VALUES (5, 'ben', 'BEN CRUZ')")
+        Q("INSERT INTO TBLDRIVERS (DID, DNAME) VALUES (1, 'ALAN')")
+        Q("INSERT INTO TBLTAXIUNITS (UID, UNUM, UPLATE, RATEID, DID) VALUES (1, 'T1', 'PLT1', 1, 1)")
+        Q("INSERT INTO TBLDISBURSEMENT (DBID, DBCVNO, DBDESC, DBAMT, UID) VALUES (1, 'CV1', 'TOWING', 250, 1)")
+        Q("INSERT INTO TBLDISBURSEMENT (DBID, DBCVNO, DBDESC, DBAMT, UID) VALUES (2, 'CV2', 'FUEL', 100, 1)")
+        Q("INSERT INTO TBLACCIDENT (ACCID, UID, DID, ACCDATE, ACCTIME, ISPOLICENOTIFIED, PREPBY, CHECKBY, APPBY, ISCHARGEDRIVER, ISCHARGEADVERSARY) " &
+          "VALUES (1, 1, 1, CURRENT_DATE, CURRENT_TIME, 0, 5, 1, 5, 0, 0)")
+        Q("INSERT INTO TBLACCIDENT_DB (ACCID, LINE, DBID) VALUES (1, 1, 1)")
+        Q("INSERT INTO TBLACCIDENT_DB (ACCID, LINE, DBID) VALUES (1, 2, 2)")
+        Using f As New FRMACCIDENT_REPORT With {.accid = 1}
+            f.Show()
+            Assert.Equal({"ben", "rosa", "ben"}, {"cmbPrep", "cmbChecked", "cmbApp"}.Select(Function(n) Ctl(Of ComboBox)(f, n).Text))
+            Assert.Equal("350.00", Ctl(Of Label)(f, "lbTotal").Text)
+            Press(f, "btnEdit")
+            Dim dg1 As DataGridView = Ctl(Of DataGridView)(f, "dg1")
+            dg1.CurrentCell = dg1.Rows(0).Cells(1)
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                .Invoke(dg1, New Object() {New KeyEventArgs(Keys.Delete)})
+            Application.DoEvents()
+            Assert.Equal({"2 FUEL 100.00"}, Cells(f, "dg1").Select(Function(c) String.Join(" ", c)))
+            Assert.Equal("100.00", Ctl(Of Label)(f, "lbTotal").Text)
+            Press(f, "btnNew")
+            Assert.Equal("0.00", Ctl(Of Label)(f, "lbTotal").Text)
+        End Using
+    End Sub
 End Class

@@ -105,6 +105,16 @@ Public Class DispatchTests
             Dim dispatch As New FRMTAXI_DISPATCHING With {.uid = 1}
             dispatch.ShowDialog()
             Assert.Equal("Unit is already dispatch on this date.", Said.Last)
+            ' A range whose first day is free is refused for a later day already taken.
+            Expect(Sub(f)
+                       Ctl(Of NumericUpDown)(f, "nudDays").Value = 2
+                       Ctl(Of DateTimePicker)(f, "dt").Value = Today.AddDays(-1)
+                       Press(f, "btnDispatch")
+                       Press(f, "btnCancel")
+                   End Sub, "OK")
+            dispatch = New FRMTAXI_DISPATCHING With {.uid = 1}
+            dispatch.ShowDialog()
+            Assert.Equal("Unit is already dispatch on this date.", Said.Last)
 
             SelectRow(m, RowOf(m, 2))
             Expect(Sub(f)

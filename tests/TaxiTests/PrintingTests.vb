@@ -14,13 +14,25 @@ Public Class PrintingTests
         Return text
     End Function
 
+    ''' <summary>The PDF printer's new files in job order, once all n are written.</summary>
+    Private Function NewPdfs(before As String(), n As Integer) As List(Of String)
+        Dim found As New List(Of String)
+        For i As Integer = 1 To 200
+            found = PdfFiles().Except(before).OrderBy(Function(p) CInt(Text.RegularExpressions.Regex.Match(p, "job_(\d+)").Groups(1).Value)).ToList
+            If found.Count = n AndAlso found.All(Function(p) Shell("pdfinfo", """" & p & """").Contains("Pages:")) Then Exit For
+            Threading.Thread.Sleep(200)
+        Next
+        Return found
+    End Function
+
     Private Function Pages(f As Form) As Integer
         Return CInt(Ctl(Of TextBox)(f, "txtTo").Text)
     End Function
 
     ''' <summary>
     ''' The masterlist's Print: the preview counts pages anew for landscape, and the PDF printer
-    ''' gets that many pages, the last one (read back by OCR) with the header and the last row.
+    ''' gets that many pages, the last one (read back by OCR) with the header and the last row; a
+    ''' range prints only its pages.
     ''' </summary>
     <Fact>
     Public Sub DriverMasterlistPrintsEveryRowToThePdfPrinter()
@@ -41,6 +53,10 @@ Public Class PrintingTests
                            Sub(f)
                                landscape = Pages(f)
                                Press(f, "btnPrint")
+                               SetText(f, "txtTo", "1")
+                               Press(f, "btnPrint")
+                               SetText(f, "txtTo", "")
+                               Press(f, "btnPrint")
                            End Sub,
                            Sub(f) f.Close()))
             list.printing(1, 1)
@@ -48,13 +64,12 @@ Public Class PrintingTests
         Assert.Equal(2, portrait)
         Assert.Equal(3, landscape)
 
-        Dim pdf As String = Nothing
-        For i As Integer = 1 To 150
-            pdf = PdfFiles().Except(before).FirstOrDefault
-            If pdf IsNot Nothing AndAlso Shell("pdfinfo", """" & pdf & """").Contains("Pages:") Then Exit For
-            Threading.Thread.Sleep(200)
-        Next
+        Dim pdfs As List(Of String) = NewPdfs(before, 3)
+        Dim pdf As String = pdfs(0)
         Assert.Contains("Pages:           3", Shell("pdfinfo", """" & pdf & """"))
+        ' Page 1 alone is one sheet, and an empty To prints again through the last page.
+        Assert.Contains("Pages:           1", Shell("pdfinfo", """" & pdfs(1) & """"))
+        Assert.Contains("Pages:           3", Shell("pdfinfo", """" & pdfs(2) & """"))
         Dim png As String = Path.Combine(Path.GetTempPath, "taxiprint")
         Shell("pdftoppm", "-png -r 150 -f 3 -l 3 -singlefile """ & pdf & """ " & png)
         Dim text As String = Shell("tesseract", png & ".png - --psm 1")

@@ -51,9 +51,17 @@ Public Class RemittanceTests
                        Remit(Nothing, "900")(f)
                    End Sub, "Yes")
             Press(r, "btnEdit")
+            Assert.Equal(100.0, CDbl(Scalar("SELECT ARAMT FROM TBLAR")))
+            Assert.Single(Q("SELECT * FROM TBLAR").Rows)
+
+            ' Paid in full on a later edit: the receivable goes with the shortage.
+            Press(r, "btnView")
+            SelectRow(r, RowOf(r, 1))
+            Expect(Remit(Nothing, "1000"), "Yes")
+            Press(r, "btnEdit")
         End Using
-        Assert.Equal(100.0, CDbl(Scalar("SELECT ARAMT FROM TBLAR")))
-        Assert.Single(Q("SELECT * FROM TBLAR").Rows)
+        Assert.Empty(Q("SELECT * FROM TBLAR").Rows)
+        Assert.Equal(0, CInt(Scalar("SELECT ISAR FROM TBLREMITTANCES")))
         Assert.Single(Q("SELECT * FROM TBLREMITTANCES").Rows)
     End Sub
 
