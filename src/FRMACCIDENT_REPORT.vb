@@ -282,7 +282,7 @@ Public Partial Class FRMACCIDENT_REPORT
 		sql.InitConnection()
 		dg1.Rows.Clear()
 		sql.AddParam("@ACCID", Me.accid, DbType.Int32)
-		Dim res As Boolean = sql.ReadQuery("Select A.DBID, DBDESC, DBAMT FROM TBLACCIDENT_DB A" & _
+		sql.ReadQuery("Select A.DBID, DBDESC, DBAMT FROM TBLACCIDENT_DB A" & _
 											   " INNER JOIN TBLDISBURSEMENT B On B.DBID = A.DBID" & _
 													" WHERE ACCID = @ACCID")
 
@@ -540,9 +540,9 @@ Public Partial Class FRMACCIDENT_REPORT
 		sql.AddParam("@ACCNOTE", txtNote.Text.Trim, DbType.String)
 		' The BindingSource items are KeyValuePairs from loadAdmin. Key 0 means no approver was
 		' chosen.
-		sql.AddParam("@PREPBY", CType(CType(cmbPrep.SelectedItem, Object), KeyValuePair(Of Integer, String)).Key, DbType.Int32)
-		sql.AddParam("@CHECKBY", CType(CType(cmbChecked.SelectedItem, Object), KeyValuePair(Of Integer, String)).Key, DbType.Int32)
-		sql.AddParam("@APPBY", CType(CType(cmbApp.SelectedItem, Object), KeyValuePair(Of Integer, String)).Key, DbType.Int32)
+		sql.AddParam("@PREPBY", CType(cmbPrep.SelectedItem, KeyValuePair(Of Integer, String)).Key, DbType.Int32)
+		sql.AddParam("@CHECKBY", CType(cmbChecked.SelectedItem, KeyValuePair(Of Integer, String)).Key, DbType.Int32)
+		sql.AddParam("@APPBY", CType(cmbApp.SelectedItem, KeyValuePair(Of Integer, String)).Key, DbType.Int32)
 		sql.AddParam("@ADNAME", txtAdName.text.trim, DbType.String)
 		sql.AddParam("@ADPLATE", txtAdPlate.text.trim, DbType.String)
         sql.AddParam("@ISCHARGEDRIVER", cb1.Checked, DbType.Int32)
@@ -647,7 +647,7 @@ Public Partial Class FRMACCIDENT_REPORT
 
 		Dim sqlr As String = "INSERT INTO TBLAR (ARID, DID, ARDATE, ARAMT, ARDESC, REMITID, ACCID)" & vbTab & vbTab & vbTab & vbTab & _
 				  "VALUES(@ARID, @DID, @ARDATE, @ARAMT, @ARDESC, @REMITID, @ACCID)"
-		Dim success As Boolean = sql.ExecuteQuery(sqlr)
+		sql.ExecuteQuery(sqlr)
 
 	End Sub
 
@@ -666,7 +666,7 @@ Public Partial Class FRMACCIDENT_REPORT
 
 		Dim sqlr As String = "INSERT INTO TBLAR (ARID, DID, ARDATE, ARAMT, ARDESC, REMITID, ACCID)" & vbTab & vbTab & vbTab & vbTab & _
 				  "VALUES(@ARID, @DID, @ARDATE, @ARAMT, @ARDESC, @REMITID, @ACCID)"
-		Dim success As Boolean = sql.ExecuteQuery(sqlr)
+		sql.ExecuteQuery(sqlr)
 
 	End Sub
 
