@@ -51,26 +51,22 @@ Public Partial Class FRMTAXI_DISPATCHING
 	
 	Sub BtnDispatchClick(sender As Object, e As EventArgs)
 		If txtDriver.Tag Is Nothing Then
-			Dim msg As String = "Please select driver."
-			MsgBox(msg, MsgBoxStyle.Exclamation)
+			MsgBox("Please select driver.", MsgBoxStyle.Exclamation)
 			Exit Sub
 		ElseIf nudDays.Value <= 0 Then
-			Dim msg As String = "Number of days must be at least 1."
-			MsgBox(msg, MsgBoxStyle.Exclamation)
+			MsgBox("Number of days must be at least 1.", MsgBoxStyle.Exclamation)
 			Exit Sub
 		End If
 		
 		Dim chkDay As Decimal
 		For chkDay = 0 To nudDays.Value - 1
 			If isDispatched(txtUnit.Tag, DateAdd(DateInterval.Day, chkDay, dt.Value)) = True Then
-				Dim msg As String = "Unit is already dispatch on this date."
-				MsgBox(msg, MsgBoxStyle.Exclamation)
+				MsgBox("Unit is already dispatch on this date.", MsgBoxStyle.Exclamation)
 				Exit Sub
 			End If
 			
 			If isDriverDispatched(txtDriver.Tag, DateAdd(DateInterval.Day, chkDay, dt.Value)) = True Then
-				Dim msg As String = "Driver is already dispatch on this date."
-				MsgBox(msg, MsgBoxStyle.Exclamation)
+				MsgBox("Driver is already dispatch on this date.", MsgBoxStyle.Exclamation)
 				Exit Sub
 			End If
 		Next
@@ -79,8 +75,7 @@ Public Partial Class FRMTAXI_DISPATCHING
 			' Leave blocks dispatch only when the selected driver's name matches the assigned
 			' driver's name.
 			If txtDriver.Text.Trim = txtAssign.Text.Trim Then
-				Dim msg As String = "This driver in on leave."
-				MsgBox(msg, MsgBoxStyle.Exclamation)
+				MsgBox("This driver in on leave.", MsgBoxStyle.Exclamation)
 				Exit Sub
 			End If
 		End If
@@ -106,8 +101,7 @@ Public Partial Class FRMTAXI_DISPATCHING
 				"VALUES(@DPID, @UID, @DID, @DPDATE, @DPTIME)")
 		Next
 		
-		Dim doneMsg As String = "Unit has been dispatched."
-		MsgBox(doneMsg)
+		MsgBox("Unit has been dispatched.")
 		clearFields
 		Close
 	End Sub
