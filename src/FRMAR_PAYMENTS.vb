@@ -20,8 +20,8 @@ Public Class FRMAR_PAYMENTS
 		
 		sql.InitConnection
 		strSql = "Select PID, A.ARID, PDATE, DNAME, PAMT FROM TBLAR_PAYMENTS A" & _
-			"			INNER JOIN (Select ARID, C.DID, DNAME FROM " & _
-			"TBLAR B INNER JOIN TBLDRIVERS C On C.DID = B.DID) D " & _
+			"			INNER JOIN (Select ARID, B.DID, IIF(B.DID = 0, ADNAME, DNAME) DNAME FROM " & _
+			"TBLAR B LEFT JOIN TBLDRIVERS C On C.DID = B.DID LEFT JOIN TBLACCIDENT E On E.ACCID = B.ACCID) D " & _
 			"			ON D.ARID = A.ARID "
 		' "All" is a lower bound on the date. Cb1CheckedChanged sets dt1 to 1/1/1970 for this
 		' branch.

@@ -727,9 +727,8 @@ Public Class FRMDISBURSEMENT_CASH_ENTRY
             ' The charge type has to be restored first: its handler resets the unit list whenever
             ' the choice is not index 1.
             If cmbChargeType.SelectedIndex = 1 Then
-                ' FindString matches a prefix, because the unit list shows the number followed by
-                ' the plate.
-                cmbUnit.SelectedIndex = cmbUnit.FindString(follow("UNUM"))
+                ' The unit list shows the number followed by the plate.
+                cmbUnit.SelectedIndex = cmbUnit.FindStringExact(follow("UNUM").ToString + " " + follow("UPLATE").ToString)
             End If
             cmbExpType.SelectedIndex = cmbExpType.FindStringExact(follow("EXPDESC"))
         End If

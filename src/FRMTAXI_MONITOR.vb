@@ -55,7 +55,7 @@ Public Partial Class FRMTAXI_MONITOR
 		sql4 = "Select * FROM TBLTAXI_JOBORDER" & _
 			"			WHERE JOTIMEIN <= @DATE1 AND JOTIMEOUT IS NULL"
 		
-		sqlTaxiCon.AddParam("@DATE1", Now, DbType.Date)
+		sqlTaxiCon.AddParam("@DATE1", Now, DbType.DateTime)
 		
 		sqlTaxiCon.ReadQuery(sql4)
 		Dim dt4 As DataTable = sqlTaxiCon.ds.Tables(0)

@@ -19,8 +19,8 @@ Public Class SQLControl2
     Public Sub InitConnection()
         sb = New FbConnectionStringBuilder
         With sb
-            .UserID = "SYSDBA"
-            .Password = "masterkey"
+            .UserID = My.Settings.dbuser
+            .Password = My.Settings.dbpassword
             .Dialect = 3
             .DataSource = My.Settings.dbserver
             .Port = My.Settings.dbport

@@ -67,6 +67,30 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("SYSDBA")> _
+        Public Property dbuser() As String
+            Get
+                Return CType(Me("dbuser"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("dbuser") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("masterkey")> _
+        Public Property dbpassword() As String
+            Get
+                Return CType(Me("dbpassword"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("dbpassword") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("")> _
         Public Property otherprinter() As String
             Get

@@ -3,6 +3,8 @@ Public Class DisbursementTests
         Q("INSERT INTO TBLAPPROVER (APPID, APPNAME, APPREALNAME) VALUES (1, 'rosa', 'ROSA REYES')")
         Q("INSERT INTO TBLDRIVERS (DID, DNAME) VALUES (1, 'ALAN')")
         Q("INSERT INTO TBLSUPPLIERS VALUES (1, 'AUTO SUPPLY', '', '', '')")
+        Q("INSERT INTO TBLTAXIUNITS (UID, UNUM, UPLATE) VALUES (1, '10', 'AAA 100')")
+        Q("INSERT INTO TBLTAXIUNITS (UID, UNUM, UPLATE) VALUES (2, '1', 'BBB 200')")
     End Sub
 
     ''' <summary>Fills the voucher's common fields; purpose and payment type by list position.</summary>
@@ -33,7 +35,8 @@ Public Class DisbursementTests
                        Press(f, "btnSave")
                        Voucher(f, "CV-2", 2, 4, "1,000")
                        SetText(f, "txtPayee", "SHELL")
-                       Ctl(Of ComboBox)(f, "cmbChargeType").SelectedIndex = 2
+                       Ctl(Of ComboBox)(f, "cmbChargeType").SelectedIndex = 1
+                       Ctl(Of ComboBox)(f, "cmbUnit").SelectedIndex = 2
                        Ctl(Of ComboBox)(f, "cmbExpType").SelectedIndex = 1
                        Press(f, "btnSave")
                        SetText(f, "txtBank", "BPI")
@@ -47,10 +50,16 @@ Public Class DisbursementTests
             Press(v, "btnView")
             Assert.Equal({"CV-1 CASH MERALCO ADMIN EXPENSE 150.00", "CV-2 CHECK SHELL OPERATION EXPENSE 1,000.00"},
                          Cells(v).Select(Function(r) String.Join(" ", r(1), r(2), r(4), r(7), r(8))))
+            SelectRow(v, 1)
+            Expect(Sub(f)
+                       Press(f, "btnSave")
+                       Press(f, "btnClose")
+                   End Sub, "Yes")
+            Press(v, "btnEdit")
         End Using
         Assert.Equal(coh - 150, getLastDayEndingBalCOH(Today.AddDays(1)))
         Assert.Equal(cib - 1000, getLastDayEndingBalCIB(Today.AddDays(1)))
-        Assert.Equal("BPI 000123 2 1", String.Join(" ", Q("SELECT BANK, CHECKNUM, ADEXPID + 2, EXPID FROM TBLDISBURSEMENT WHERE DBCVNO = 'CV-2'").Rows(0).ItemArray))
+        Assert.Equal("BPI 000123 2 1 2", String.Join(" ", Q("SELECT BANK, CHECKNUM, ADEXPID + 2, EXPID, UID FROM TBLDISBURSEMENT WHERE DBCVNO = 'CV-2'").Rows(0).ItemArray))
     End Sub
 
     <Fact>

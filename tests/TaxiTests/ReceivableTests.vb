@@ -38,10 +38,20 @@ Public Class ReceivableTests
         Fresh()
         Receivables()
         Q("INSERT INTO TBLAR_PAYMENTS VALUES (2, 1, @p0, 120)", Today)
+        Q("INSERT INTO TBLACCIDENT (ACCID, ADNAME) VALUES (1, 'BEN')")
+        Q("INSERT INTO TBLAR (ARID, DID, ARDATE, ARAMT, ARDESC, REMITID, ACCID) VALUES (3, 0, @p0, 900, 'DAMAGE', 0, 1)", Today)
+        Q("INSERT INTO TBLAR_PAYMENTS VALUES (3, 3, @p0, 400)", Today)
+        Using p As New FRMAR_PAYMENTS
+            p.Show()
+            Press(p, "btnView")
+            Assert.Equal("BEN", Cells(p).Single(Function(r) r(1) = "3")(3))
+        End Using
         Using v As New FRMAR_VIEW
             v.Show()
             Ctl(Of ComboBox)(v, "cmbType").SelectedIndex = 1
             Press(v, "btnView")
+            Assert.Equal("BEN", Cells(v).Single(Function(r) r(1) = "3")(3))
+            Assert.Equal("820.00", Ctl(Of Label)(v, "lbTotal").Text)
             Dim i As Integer = Cells(v).FindIndex(Function(r) r(0) = "1")
             SelectRow(v, i)
             Dim shown As List(Of String()) = Nothing
